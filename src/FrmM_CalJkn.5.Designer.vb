@@ -1,0 +1,49 @@
+Partial Class FrmM_CalJkn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Opt_gm0833 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0826 As System.Windows.Forms.TextBox
+    Friend WithEvents Label622 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0825 As System.Windows.Forms.TextBox
+    Friend WithEvents Label623 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0824 As System.Windows.Forms.TextBox
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0823 As System.Windows.Forms.TextBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label709 As System.Windows.Forms.Label
+    Friend WithEvents Label710 As System.Windows.Forms.Label
+    Friend WithEvents Label711 As System.Windows.Forms.Label
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Label256 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0830 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0829 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0828 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Tab_P081 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0802 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_gm0001 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0004 As System.Windows.Forms.Panel
+    Friend WithEvents Opt_gm0869 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0866 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0868 As System.Windows.Forms.RadioButton
+    Friend WithEvents Txt_gm0841 As System.Windows.Forms.TextBox
+    Friend WithEvents Opt_gm0867 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0864 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0865 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0853 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0855 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0863 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0861 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0862 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0860 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0856 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm0861 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0860 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class FrmM_CalJkn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Gpb_gm0850 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0852 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0853 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0852 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0851 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0851 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0850 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0840 As System.Windows.Forms.TextBox
+    Friend WithEvents Pic_gm0800 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_P082 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0803 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox83 As GroupBox
+    Friend WithEvents GroupBox37 As GroupBox
+    Friend WithEvents Panel79 As Panel
+    Friend WithEvents Opt_gm0880 As RadioButton
+    Friend WithEvents Opt_gm0881 As RadioButton
+    Friend WithEvents Gpb_gm0880 As GroupBox
+    Friend WithEvents GroupBox19 As GroupBox
+    Friend WithEvents Lbl_gm0882 As Label
+    Friend WithEvents Pnl_gm0881 As Panel
+    Friend WithEvents Btn_gm0802 As Button
+    Friend WithEvents Btn_gm0803 As Button
+    Friend WithEvents Pnl_gm0882 As Panel
+    Friend WithEvents Btn_gm0800 As Button
+    Friend WithEvents Btn_gm0801 As Button
+    Friend WithEvents Lbl_gm0881 As Label
+    Friend WithEvents Panel74 As Panel
+    Friend WithEvents Opt_gm0882 As RadioButton
+    Friend WithEvents Opt_gm0883 As RadioButton
+    Friend WithEvents Label583 As Label
+    Friend WithEvents Label581 As Label
+    Friend WithEvents Lbl_gm0801 As Label
+    Friend WithEvents Label578 As Label
+    Friend WithEvents Txt_gm0855 As TextBox
+    Friend WithEvents Label585 As Label
+    Friend WithEvents Txt_gm0854 As TextBox
+    Friend WithEvents Lbl_gm0800 As Label
+    Friend WithEvents Label588 As Label
+    Friend WithEvents Label587 As Label
+    Friend WithEvents Txt_gm0853 As TextBox
+    Friend WithEvents Label584 As Label
+    Friend WithEvents Txt_gm0852 As TextBox
+    Friend WithEvents Gpb_gm0881 As GroupBox
+    Friend WithEvents Label280 As Label
+    Friend WithEvents Label279 As Label
+    Friend WithEvents Label275 As Label
+    Friend WithEvents Label277 As Label
+    Friend WithEvents Label274 As Label
+    Friend WithEvents Label273 As Label
+End Class

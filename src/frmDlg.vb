@@ -1,0 +1,6 @@
+''' <summary>
+''' This declaration adds no members of its own.
+''' </summary>
+Public Class frmDlg
+
+End Class
