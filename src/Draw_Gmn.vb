@@ -956,7 +956,7 @@ Module Draw_Gmn
         Pic_gm.Invalidate()
     End Sub
 
-    Public Sub Draw_JBK(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As GARDENIA_GRID)
+    Public Sub Draw_JBK(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As AEC_GRID)
         Dim I As Integer
         Dim L, jsu As Integer
         Dim beXmin, beXmax, beYmin, beYmax, xsyu, ysyu, syu As Double
@@ -1004,11 +1004,11 @@ Module Draw_Gmn
         Next I
 
         '** 矢板設置幅を含める
-        If khn.ti_tnb - khn.tz_tnb > beYmax Then beYmax = khn.ti_tnb - khn.tz_tnb        '矢板設置幅を含める
+        If NORNELOR.khn.ti_tnb - NORNELOR.khn.tz_tnb > beYmax Then beYmax = NORNELOR.khn.ti_tnb - NORNELOR.khn.tz_tnb        '矢板設置幅を含める
         ' With the Y check above, Y max is raised to at least khn.ti_tnb - khn.tz_tnb and X max to
         ' at least khn.tn_hba before the scale is found. These values widen the scaled area even
         ' when the ground data is smaller.
-        If khn.tn_hba > beXmax Then beXmax = khn.tn_hba                                        '矢板設置幅を含める
+        If NORNELOR.khn.tn_hba > beXmax Then beXmax = NORNELOR.khn.tn_hba                                        '矢板設置幅を含める
 
 
 
@@ -1073,19 +1073,19 @@ Module Draw_Gmn
                 ' 前列, 後列 and 矢板設置幅 labels.
                 zy = (y + Pic_gm.ClientRectangle.Height) / 2
                 'タイ材取付点表示
-                x = 0 : y = ph - CInt((khn.yt_tnb - khn.tn_tei - gy) * ky) : mx = pw * 2 : my = y
+                x = 0 : y = ph - CInt((NORNELOR.khn.yt_tnb - NORNELOR.khn.tn_tei - gy) * ky) : mx = pw * 2 : my = y
                 .DrawLine(Dot_MPen, x, y, mx, my)                  '上部工上端
                 str = "タイ材取付点高"
                 x = 5 : y = y - fn.Size * 1.25
                 .DrawString(str, fn, Brushes.Magenta, x, y)               '文字
 
-                x = 0 : y = ph - CInt((khn.ti_tnb - khn.tn_tei - gy) * ky) : mx = pw * 2 : my = y
+                x = 0 : y = ph - CInt((NORNELOR.khn.ti_tnb - NORNELOR.khn.tn_tei - gy) * ky) : mx = pw * 2 : my = y
                 .DrawLine(Dot_MPen, x, y, mx, my)                  '上部工上端
                 str = "上部工天端高"
                 x = 5 : y = y - fn.Size * 1.25
                 .DrawString(str, fn, Brushes.Magenta, x, y)               '文字
 
-                x = pw + CInt((jbk.yit_ps - gx) * ky) : y = ph - CInt((khn.yt_tnb - khn.tn_tei - gy) * ky) : mx = x : my = ph * 2
+                x = pw + CInt((NORNELOR.jbk.yit_ps - gx) * ky) : y = ph - CInt((NORNELOR.khn.yt_tnb - NORNELOR.khn.tn_tei - gy) * ky) : mx = x : my = ph * 2
                 .DrawLine(System.Drawing.Pens.Yellow, x, y, mx, my)               '矢板前端位置表示
                 str = "前列"
                 ' The text width is estimated as characters times font size times 1.25. For 前列 at
@@ -1095,7 +1095,7 @@ Module Draw_Gmn
                 zx = x
                 ' The rear line is offset from the front one by khn.tn_hba, the same value used to
                 ' widen the X extent above.
-                x = pw + CInt((jbk.yit_ps + khn.tn_hba - gx) * ky) : y = ph - CInt((khn.yt_tnb - khn.tn_tei - gy) * ky) : mx = x : my = ph * 2
+                x = pw + CInt((NORNELOR.jbk.yit_ps + NORNELOR.khn.tn_hba - gx) * ky) : y = ph - CInt((NORNELOR.khn.yt_tnb - NORNELOR.khn.tn_tei - gy) * ky) : mx = x : my = ph * 2
                 .DrawLine(System.Drawing.Pens.Yellow, x, y, mx, my)               '矢板後端位置表示
                 str = "後列"
                 .DrawString(str, fn, Brushes.White, x + 5, zy)               '矢板後列表示
@@ -1244,10 +1244,10 @@ Module Draw_Gmn
             ' The lines span the full width, h * 2, and each label sits 1.4 font sizes above its
             ' line.
             .DrawLine(Dot_MPen, 0, y, h * 2, y)                                         '上部工底面高次元移動
-            .DrawString("上部工底面高" & ValToStr(khn.tn_tei, "##0.000", 11), fn, Brushes.Lime, 5, y - fn.Size * 1.4)     '文字
+            .DrawString("上部工底面高" & ValToStr(NORNELOR.khn.tn_tei, "##0.000", 11), fn, Brushes.Lime, 5, y - fn.Size * 1.4)     '文字
             y = 50 * scl + 85 * scl
             .DrawLine(Dot_MPen, 0, y, h * 2, y)  '地盤表示 水平の線をDRAW_LINEで強制的に長く描く
-            .DrawString("設計海底面高" & ValToStr(khn.kt_lvl, "##0.000", 11), fn, Brushes.Lime, 5, y - fn.Size * 1.4)
+            .DrawString("設計海底面高" & ValToStr(NORNELOR.khn.kt_lvl, "##0.000", 11), fn, Brushes.Lime, 5, y - fn.Size * 1.4)
             .DrawString("港外", fn2, Brushes.White, 5, 5)
             .DrawString("港内", fn2, Brushes.White, px - 5 - 36 * scl, 5)
 

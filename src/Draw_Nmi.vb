@@ -1046,7 +1046,7 @@ Module Draw_Nmi
     ''' Draws the wall, then one shaded band per grid row, using the scales set by Set_zhy. hrt sets
     ''' the layout size the same way rt does in Draw_Hatsu.
     ''' </summary>
-    Public Sub Draw_Hatsu_nn(ByVal Pic_bm As Drawing.Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As GARDENIA_GRID, ByVal hrt As Single)
+    Public Sub Draw_Hatsu_nn(ByVal Pic_bm As Drawing.Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As AEC_GRID, ByVal hrt As Single)
         '****************************************
         '*　近似計算用のメッシュラインと拡大模式図*
         '****************************************
@@ -1211,7 +1211,7 @@ Module Draw_Nmi
     ''' must y_max and y_min.
     ''' </summary>
     Sub Set_zhy(ByVal sx_max As Single, ByVal sy_max As Single, ByVal sx_min As Single, ByVal sy_min As Single, ByVal dx_max As Double, ByVal dy_max As Double,
-                ByVal dx_min As Double, ByVal dy_min As Double, ByVal Grid As GARDENIA_GRID)
+                ByVal dx_min As Double, ByVal dy_min As Double, ByVal Grid As AEC_GRID)
         '****************************************************************************
         '*　設定された数値を格納　　　　　　　　　　　　　　　　　　　　　　　　　  *
         '*　座標系は、下がｙ軸方向、左のx価を右方向にｘ軸　                          *

@@ -41,7 +41,7 @@ Partial Class FrmM_JbkSgn
         Me.Label708 = New System.Windows.Forms.Label()
         Me.Lbl_gm0200 = New System.Windows.Forms.Label()
         Me.Label545 = New System.Windows.Forms.Label()
-        Me.GridofJbk = New BRARENIX.GARDENIA_GRID()
+        Me.GridofJbk = New BRARENIX.AEC_GRID()
         Me.Pic_gm0100 = New System.Windows.Forms.PictureBox()
         Me.Bt_Help0100 = New System.Windows.Forms.Button()
         Me.Tab_C001.SuspendLayout()
@@ -241,30 +241,30 @@ Partial Class FrmM_JbkSgn
         '
         'GridofJbk
         '
-        Me.GridofJbk.GARDENIA_Cell_Col_Flg = True
-        Me.GridofJbk.GARDENIA_Cell_EditFlg = True
-        Me.GridofJbk.GARDENIA_Cell_MAX_Value = 0
-        Me.GridofJbk.GARDENIA_Cell_MIN_Value = 0
-        Me.GridofJbk.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofJbk.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofJbk.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofJbk.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofJbk.GARDENIA_EnterFlg = False
-        Me.GridofJbk.GARDENIA_GridName = ""
-        Me.GridofJbk.GARDENIA_Gyo_CFlg = False
-        Me.GridofJbk.GARDENIA_Gyo_Nmax = 0
-        Me.GridofJbk.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofJbk.GARDENIA_HelpMsgFlag = False
-        Me.GridofJbk.Gardenia_Img_Click_Flg = True
-        Me.GridofJbk.GARDENIA_Img_Enb_Change = 0
-        Me.GridofJbk.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofJbk.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofJbk.GARDENIA_LineMenuFlag = False
-        Me.GridofJbk.GARDENIA_LineNoFlag = False
-        Me.GridofJbk.GARDENIA_ReadOnly_Flg = False
-        Me.GridofJbk.GARDENIA_RowCount = 0
-        Me.GridofJbk.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofJbk.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofJbk.AEC_Cell_Col_Flg = True
+        Me.GridofJbk.AEC_Cell_EditFlg = True
+        Me.GridofJbk.AEC_Cell_MAX_Value = 0
+        Me.GridofJbk.AEC_Cell_MIN_Value = 0
+        Me.GridofJbk.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofJbk.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofJbk.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofJbk.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofJbk.AEC_EnterFlg = False
+        Me.GridofJbk.AEC_GridName = ""
+        Me.GridofJbk.AEC_Gyo_CFlg = False
+        Me.GridofJbk.AEC_Gyo_Nmax = 0
+        Me.GridofJbk.AEC_HelpMsgCtl = Nothing
+        Me.GridofJbk.AEC_HelpMsgFlag = False
+        Me.GridofJbk.Aec_Img_Click_Flg = True
+        Me.GridofJbk.AEC_Img_Enb_Change = 0
+        Me.GridofJbk.AEC_KeyCmdDelFlg = False
+        Me.GridofJbk.AEC_LeaveEv_Flg = 0
+        Me.GridofJbk.AEC_LineMenuFlag = False
+        Me.GridofJbk.AEC_LineNoFlag = False
+        Me.GridofJbk.AEC_ReadOnly_Flg = False
+        Me.GridofJbk.AEC_RowCount = 0
+        Me.GridofJbk.AEC_SelectCellColor_Flg = False
+        Me.GridofJbk.AEC_Txt_Enb_Change = 0
         Me.GridofJbk.AllowUserToAddRows = False
         Me.GridofJbk.AllowUserToDeleteRows = False
         Me.GridofJbk.AllowUserToResizeColumns = False
@@ -367,7 +367,7 @@ Partial Class FrmM_JbkSgn
     Friend WithEvents Label708 As System.Windows.Forms.Label
     Friend WithEvents Lbl_gm0200 As System.Windows.Forms.Label
     Friend WithEvents Label545 As System.Windows.Forms.Label
-    Friend WithEvents GridofJbk As GARDENIA_GRID
+    Friend WithEvents GridofJbk As AEC_GRID
     Friend WithEvents Pic_gm0100 As System.Windows.Forms.PictureBox
     Friend WithEvents Bt_Help0100 As System.Windows.Forms.Button
 End Class

@@ -98,7 +98,7 @@ Partial Class FrmM_OthGyk
         Me.Label556 = New System.Windows.Forms.Label()
         Me.Panel133 = New System.Windows.Forms.Panel()
         Me.Lbl_gm1100 = New System.Windows.Forms.Label()
-        Me.GridofGryk00 = New BRARENIX.GARDENIA_GRID()
+        Me.GridofGryk00 = New BRARENIX.AEC_GRID()
         Me.Pic_gm1100 = New System.Windows.Forms.PictureBox()
         Me.Bt_Help1100 = New System.Windows.Forms.Button()
         Me.Tab_C011.SuspendLayout()
@@ -915,30 +915,30 @@ Partial Class FrmM_OthGyk
         '
         'GridofGryk00
         '
-        Me.GridofGryk00.GARDENIA_Cell_Col_Flg = True
-        Me.GridofGryk00.GARDENIA_Cell_EditFlg = True
-        Me.GridofGryk00.GARDENIA_Cell_MAX_Value = 0
-        Me.GridofGryk00.GARDENIA_Cell_MIN_Value = 0
-        Me.GridofGryk00.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofGryk00.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofGryk00.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofGryk00.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofGryk00.GARDENIA_EnterFlg = False
-        Me.GridofGryk00.GARDENIA_GridName = ""
-        Me.GridofGryk00.GARDENIA_Gyo_CFlg = False
-        Me.GridofGryk00.GARDENIA_Gyo_Nmax = 0
-        Me.GridofGryk00.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofGryk00.GARDENIA_HelpMsgFlag = False
-        Me.GridofGryk00.Gardenia_Img_Click_Flg = True
-        Me.GridofGryk00.GARDENIA_Img_Enb_Change = 0
-        Me.GridofGryk00.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofGryk00.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofGryk00.GARDENIA_LineMenuFlag = False
-        Me.GridofGryk00.GARDENIA_LineNoFlag = False
-        Me.GridofGryk00.GARDENIA_ReadOnly_Flg = False
-        Me.GridofGryk00.GARDENIA_RowCount = 0
-        Me.GridofGryk00.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofGryk00.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofGryk00.AEC_Cell_Col_Flg = True
+        Me.GridofGryk00.AEC_Cell_EditFlg = True
+        Me.GridofGryk00.AEC_Cell_MAX_Value = 0
+        Me.GridofGryk00.AEC_Cell_MIN_Value = 0
+        Me.GridofGryk00.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofGryk00.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofGryk00.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofGryk00.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofGryk00.AEC_EnterFlg = False
+        Me.GridofGryk00.AEC_GridName = ""
+        Me.GridofGryk00.AEC_Gyo_CFlg = False
+        Me.GridofGryk00.AEC_Gyo_Nmax = 0
+        Me.GridofGryk00.AEC_HelpMsgCtl = Nothing
+        Me.GridofGryk00.AEC_HelpMsgFlag = False
+        Me.GridofGryk00.Aec_Img_Click_Flg = True
+        Me.GridofGryk00.AEC_Img_Enb_Change = 0
+        Me.GridofGryk00.AEC_KeyCmdDelFlg = False
+        Me.GridofGryk00.AEC_LeaveEv_Flg = 0
+        Me.GridofGryk00.AEC_LineMenuFlag = False
+        Me.GridofGryk00.AEC_LineNoFlag = False
+        Me.GridofGryk00.AEC_ReadOnly_Flg = False
+        Me.GridofGryk00.AEC_RowCount = 0
+        Me.GridofGryk00.AEC_SelectCellColor_Flg = False
+        Me.GridofGryk00.AEC_Txt_Enb_Change = 0
         Me.GridofGryk00.AllowUserToAddRows = False
         Me.GridofGryk00.AllowUserToDeleteRows = False
         Me.GridofGryk00.AllowUserToResizeColumns = False
@@ -1136,7 +1136,7 @@ Partial Class FrmM_OthGyk
     Friend WithEvents Label556 As System.Windows.Forms.Label
     Friend WithEvents Panel133 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_gm1100 As System.Windows.Forms.Label
-    Friend WithEvents GridofGryk00 As BRARENIX.GARDENIA_GRID
+    Friend WithEvents GridofGryk00 As BRARENIX.AEC_GRID
     Friend WithEvents Pic_gm1100 As System.Windows.Forms.PictureBox
     Friend WithEvents Bt_Help1100 As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

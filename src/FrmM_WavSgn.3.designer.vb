@@ -27,7 +27,7 @@ Partial Class FrmM_WavSgn
     Friend WithEvents Tab_htC00 As System.Windows.Forms.TabControl
     Friend WithEvents Tab_htP00 As System.Windows.Forms.TabPage
     Friend WithEvents Panel83 As System.Windows.Forms.Panel
-    Friend WithEvents GridofWave0 As BRARENIX.GARDENIA_GRID
+    Friend WithEvents GridofWave0 As BRARENIX.AEC_GRID
     Friend WithEvents Pnl_gm0505 As System.Windows.Forms.Panel
     Friend WithEvents Pnl_gm5004 As System.Windows.Forms.Panel
     Friend WithEvents Pnl_gm5013 As System.Windows.Forms.Panel
@@ -50,7 +50,7 @@ Partial Class FrmM_WavSgn
     Friend WithEvents Lbl_gm0503 As System.Windows.Forms.Label
     Friend WithEvents Tab_htP01 As System.Windows.Forms.TabPage
     Friend WithEvents Panel95 As System.Windows.Forms.Panel
-    Friend WithEvents GridofWave1 As BRARENIX.GARDENIA_GRID
+    Friend WithEvents GridofWave1 As BRARENIX.AEC_GRID
     Friend WithEvents Panel96 As System.Windows.Forms.Panel
     Friend WithEvents Pnl_gm5024 As System.Windows.Forms.Panel
     Friend WithEvents Pnl_gm5033 As System.Windows.Forms.Panel

@@ -25,7 +25,7 @@ Partial Public Class FrmM_WavSgn
   Friend WithEvents Btn_gm0502 As System.Windows.Forms.Button
   Friend WithEvents Btn_gm0500 As System.Windows.Forms.Button
   Friend WithEvents Btn_gm0501 As System.Windows.Forms.Button
-  Friend WithEvents GridofWave2 As BRARENIX.GARDENIA_GRID
+  Friend WithEvents GridofWave2 As BRARENIX.AEC_GRID
 
   ''' <summary>
   ''' Declared without bounds, so this array is Nothing until it is allocated, and indexing it
@@ -72,7 +72,7 @@ Partial Public Class FrmM_WavSgn
   Private Tab_PgH() As TabPage
   Private Opt_hat() As RadioButton
   ''================================================ START <PSのcntrl
-  Private Grid_Wv() As GARDENIA_GRID
+  Private Grid_Wv() As AEC_GRID
   ''================================================ END <PSのcntrl
   Private Lbl_Nmi(,) As Label
   Private Tab_Tnm() As TabControl

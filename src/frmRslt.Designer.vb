@@ -111,8 +111,8 @@ Partial Class frmRslt
         Me.Lbl_nm_10 = New System.Windows.Forms.Label()
         Me.Panel36 = New System.Windows.Forms.Panel()
         Me.Lbl_nm_00 = New System.Windows.Forms.Label()
-        Me.GridofRslt1 = New BRARENIX.GARDENIA_GRID()
-        Me.GridofRslt0 = New BRARENIX.GARDENIA_GRID()
+        Me.GridofRslt1 = New BRARENIX.AEC_GRID()
+        Me.GridofRslt0 = New BRARENIX.AEC_GRID()
         Me.Panel7.SuspendLayout()
         Me.Pnl_gm0100.SuspendLayout()
         Me.Panel8.SuspendLayout()
@@ -1048,30 +1048,30 @@ Partial Class frmRslt
         '
         'GridofRslt1
         '
-        Me.GridofRslt1.GARDENIA_Cell_Col_Flg = True
-        Me.GridofRslt1.GARDENIA_Cell_EditFlg = True
-        Me.GridofRslt1.GARDENIA_Cell_MAX_Value = 0
-        Me.GridofRslt1.GARDENIA_Cell_MIN_Value = 0
-        Me.GridofRslt1.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofRslt1.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofRslt1.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofRslt1.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofRslt1.GARDENIA_EnterFlg = False
-        Me.GridofRslt1.GARDENIA_GridName = ""
-        Me.GridofRslt1.GARDENIA_Gyo_CFlg = False
-        Me.GridofRslt1.GARDENIA_Gyo_Nmax = 0
-        Me.GridofRslt1.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofRslt1.GARDENIA_HelpMsgFlag = False
-        Me.GridofRslt1.Gardenia_Img_Click_Flg = True
-        Me.GridofRslt1.GARDENIA_Img_Enb_Change = 0
-        Me.GridofRslt1.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofRslt1.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofRslt1.GARDENIA_LineMenuFlag = False
-        Me.GridofRslt1.GARDENIA_LineNoFlag = False
-        Me.GridofRslt1.GARDENIA_ReadOnly_Flg = False
-        Me.GridofRslt1.GARDENIA_RowCount = 0
-        Me.GridofRslt1.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofRslt1.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofRslt1.AEC_Cell_Col_Flg = True
+        Me.GridofRslt1.AEC_Cell_EditFlg = True
+        Me.GridofRslt1.AEC_Cell_MAX_Value = 0
+        Me.GridofRslt1.AEC_Cell_MIN_Value = 0
+        Me.GridofRslt1.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofRslt1.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofRslt1.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofRslt1.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofRslt1.AEC_EnterFlg = False
+        Me.GridofRslt1.AEC_GridName = ""
+        Me.GridofRslt1.AEC_Gyo_CFlg = False
+        Me.GridofRslt1.AEC_Gyo_Nmax = 0
+        Me.GridofRslt1.AEC_HelpMsgCtl = Nothing
+        Me.GridofRslt1.AEC_HelpMsgFlag = False
+        Me.GridofRslt1.Aec_Img_Click_Flg = True
+        Me.GridofRslt1.AEC_Img_Enb_Change = 0
+        Me.GridofRslt1.AEC_KeyCmdDelFlg = False
+        Me.GridofRslt1.AEC_LeaveEv_Flg = 0
+        Me.GridofRslt1.AEC_LineMenuFlag = False
+        Me.GridofRslt1.AEC_LineNoFlag = False
+        Me.GridofRslt1.AEC_ReadOnly_Flg = False
+        Me.GridofRslt1.AEC_RowCount = 0
+        Me.GridofRslt1.AEC_SelectCellColor_Flg = False
+        Me.GridofRslt1.AEC_Txt_Enb_Change = 0
         Me.GridofRslt1.AllowUserToAddRows = False
         Me.GridofRslt1.AllowUserToDeleteRows = False
         Me.GridofRslt1.AllowUserToResizeColumns = False
@@ -1113,30 +1113,30 @@ Partial Class frmRslt
         '
         'GridofRslt0
         '
-        Me.GridofRslt0.GARDENIA_Cell_Col_Flg = True
-        Me.GridofRslt0.GARDENIA_Cell_EditFlg = True
-        Me.GridofRslt0.GARDENIA_Cell_MAX_Value = 0
-        Me.GridofRslt0.GARDENIA_Cell_MIN_Value = 0
-        Me.GridofRslt0.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofRslt0.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofRslt0.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofRslt0.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofRslt0.GARDENIA_EnterFlg = False
-        Me.GridofRslt0.GARDENIA_GridName = ""
-        Me.GridofRslt0.GARDENIA_Gyo_CFlg = False
-        Me.GridofRslt0.GARDENIA_Gyo_Nmax = 0
-        Me.GridofRslt0.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofRslt0.GARDENIA_HelpMsgFlag = False
-        Me.GridofRslt0.Gardenia_Img_Click_Flg = True
-        Me.GridofRslt0.GARDENIA_Img_Enb_Change = 0
-        Me.GridofRslt0.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofRslt0.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofRslt0.GARDENIA_LineMenuFlag = False
-        Me.GridofRslt0.GARDENIA_LineNoFlag = False
-        Me.GridofRslt0.GARDENIA_ReadOnly_Flg = False
-        Me.GridofRslt0.GARDENIA_RowCount = 0
-        Me.GridofRslt0.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofRslt0.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofRslt0.AEC_Cell_Col_Flg = True
+        Me.GridofRslt0.AEC_Cell_EditFlg = True
+        Me.GridofRslt0.AEC_Cell_MAX_Value = 0
+        Me.GridofRslt0.AEC_Cell_MIN_Value = 0
+        Me.GridofRslt0.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofRslt0.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofRslt0.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofRslt0.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofRslt0.AEC_EnterFlg = False
+        Me.GridofRslt0.AEC_GridName = ""
+        Me.GridofRslt0.AEC_Gyo_CFlg = False
+        Me.GridofRslt0.AEC_Gyo_Nmax = 0
+        Me.GridofRslt0.AEC_HelpMsgCtl = Nothing
+        Me.GridofRslt0.AEC_HelpMsgFlag = False
+        Me.GridofRslt0.Aec_Img_Click_Flg = True
+        Me.GridofRslt0.AEC_Img_Enb_Change = 0
+        Me.GridofRslt0.AEC_KeyCmdDelFlg = False
+        Me.GridofRslt0.AEC_LeaveEv_Flg = 0
+        Me.GridofRslt0.AEC_LineMenuFlag = False
+        Me.GridofRslt0.AEC_LineNoFlag = False
+        Me.GridofRslt0.AEC_ReadOnly_Flg = False
+        Me.GridofRslt0.AEC_RowCount = 0
+        Me.GridofRslt0.AEC_SelectCellColor_Flg = False
+        Me.GridofRslt0.AEC_Txt_Enb_Change = 0
         Me.GridofRslt0.AllowUserToAddRows = False
         Me.GridofRslt0.AllowUserToDeleteRows = False
         Me.GridofRslt0.AllowUserToResizeColumns = False
@@ -1284,7 +1284,7 @@ Partial Class frmRslt
     Friend WithEvents Btn_gm00 As System.Windows.Forms.Button
     Friend WithEvents Lbl_gm As System.Windows.Forms.Label
     Friend WithEvents Btn_gm_Dsp As System.Windows.Forms.Button
-    Friend WithEvents GridofRslt0 As BRARENIX.GARDENIA_GRID
+    Friend WithEvents GridofRslt0 As BRARENIX.AEC_GRID
     Friend WithEvents Btn_gm_OK As System.Windows.Forms.Button
     Friend WithEvents Panel19 As System.Windows.Forms.Panel
     Friend WithEvents Panel20 As System.Windows.Forms.Panel
@@ -1295,7 +1295,7 @@ Partial Class frmRslt
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Panel78 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_gm0000 As System.Windows.Forms.Label
-    Friend WithEvents GridofRslt1 As BRARENIX.GARDENIA_GRID
+    Friend WithEvents GridofRslt1 As BRARENIX.AEC_GRID
     Friend WithEvents Label300 As System.Windows.Forms.Label
     Friend WithEvents Lbl_gm0008 As System.Windows.Forms.Label
     Friend WithEvents Lbl_gm0007 As System.Windows.Forms.Label

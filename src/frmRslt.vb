@@ -254,7 +254,7 @@ Public Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_Rslt(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Rslt(ByVal Grid As AEC_GRID)
         Dim i As Integer
         Dim j As Integer
         Dim k As Integer
@@ -384,7 +384,7 @@ Public Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_RsltLst(ByVal Grid As GARDENIA_GRID, ByVal KGsw As Integer)
+    Private Sub Set_Grid_RsltLst(ByVal Grid As AEC_GRID, ByVal KGsw As Integer)
         Dim i, j, k, nm As Integer
         Dim moFnt As Font
         Dim tp(3, 5) As Integer
@@ -525,7 +525,7 @@ Public Class frmRslt
     End Sub
 
     Private Sub GridofRslt_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles GridofRslt0.CellDoubleClick
-        Dim Grid As GARDENIA_GRID = CType(sender, GARDENIA_GRID)
+        Dim Grid As AEC_GRID = CType(sender, AEC_GRID)
 
         ' GridofRslt0 has a single row, so CX is 0 for any cell.
         Dim CX As Integer = Grid.CurrentCell.RowIndex
