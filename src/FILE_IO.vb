@@ -2216,9 +2216,6 @@ EnterPoint:
     Public Sub GetRecentFile()
 
         'レジストリから取得し、表示
-        If GetSetting(ThisApp, ThisKey, "RecentFile1") = vbNullString Then
-            Exit Sub
-        End If
 
         Dim i As Integer
         Dim valArr As Object
@@ -2233,6 +2230,9 @@ EnterPoint:
             RecentFile(i + 1).Text = ""
             RecentFile(i + 1).Visible = False
         Next
+        If GetSetting(ThisApp, ThisKey, "RecentFile1") = vbNullString Then
+            Exit Sub
+        End If
 
         'レジストリの設定があればその数だけメニューを更新
         ub = UBound(valArr, 1)

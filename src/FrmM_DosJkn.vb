@@ -127,6 +127,41 @@ Public Class FrmM_DosJkn
 
     End Function
 
+    ''' <summary>
+    ''' 土層グリッドの列（12列、見出しは上部のラベル）と行をセットする
+    ''' </summary>
+    Private Sub Set_Grid_Doso(ByVal Grid As AEC_GRID, ByVal sw As Integer, ByVal Index As Integer)
+
+        Dim i As Integer
+        Dim Wd As Integer
+        Dim Cmb As DataGridViewComboBoxColumn
+
+        For i = 0 To 11
+            If i = 1 Then
+                '土質
+                Cmb = New DataGridViewComboBoxColumn
+                Cmb.Items.AddRange("砂質土", "粘性土")
+                Grid.Columns.Add(Cmb)
+                Grid.Columns(i).Width = 62
+            Else
+                Grid.Columns.Add(New DataGridViewTextBoxColumn)
+                Grid.Columns(i).Width = 76
+            End If
+        Next i
+        Grid.Columns(7).Visible = False     '未使用
+        Grid.ColumnHeadersVisible = False
+        Grid.RowHeadersWidth = 48
+        ' Ds の各配列は21個
+        Grid.RowCount = 21
+        ' 幅は表示列と縦スクロールバーの分
+        Wd = 1 + Grid.RowHeadersWidth + SystemInformation.VerticalScrollBarWidth
+        For i = 0 To Grid.ColumnCount - 1
+            If Grid.Columns(i).Visible Then Wd = Wd + Grid.Columns(i).Width
+        Next i
+        Grid.Width = Wd
+
+    End Sub
+
     Private Sub Set_Grid_Doso_Data(ByVal Grid As AEC_GRID, ByVal sw As Integer, ByVal Index As Integer)
 
         Dim i As Integer

@@ -266,6 +266,42 @@ Public Class FrmM_FskSgn
 
     End Function
 
+    ''' <summary>
+    ''' 腐食グリッドの列（見出しは上部のラベル）と行をセットする
+    ''' </summary>
+    ''' <param name="Index">0:現況 1:耐用期間</param>
+    Private Sub Set_Grid_Fsk(ByVal Grid As AEC_GRID, ByVal Index As Integer)
+
+        Dim i As Integer
+        Dim Wd As Integer
+        Dim Cmb As DataGridViewComboBoxColumn
+
+        For i = 0 To 5
+            If i = 3 Or i = 4 Then
+                '防食方法（海側・中詰）
+                Cmb = New DataGridViewComboBoxColumn
+                Cmb.Items.AddRange("電気防食", "防食なし")
+                Grid.Columns.Add(Cmb)
+            Else
+                Grid.Columns.Add(New DataGridViewTextBoxColumn)
+            End If
+            Grid.Columns(i).Width = 76
+        Next i
+        ' 防食方法は耐用期間の海側のみ表示
+        Grid.Columns(3).Visible = (Index <> 0)
+        Grid.Columns(4).Visible = False
+        Grid.ColumnHeadersVisible = False
+        Grid.RowHeadersWidth = 46
+        ' 枠に収まる5行（KYT の各配列は9個）
+        Grid.RowCount = 5
+        Wd = 1 + Grid.RowHeadersWidth
+        For i = 0 To Grid.ColumnCount - 1
+            If Grid.Columns(i).Visible Then Wd = Wd + Grid.Columns(i).Width
+        Next i
+        Grid.Width = Wd
+
+    End Sub
+
     Private Sub Set_Grid_Fsk_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal p As Integer)     'add p 2019-02-15
 
         Dim i As Integer

@@ -199,10 +199,29 @@ Public Class FrmM_JbkSgn
 
     End Sub
     '------------------------------------------------------------------------------------------
+    ' 処理概要  : グリッドコントロールの列（X,Y）と行（最大50点）を設定する
+    ' 引数      : Grid = 対象のグリッドコントロール
+    '------------------------------------------------------------------------------------------
+    Private Sub Set_Grid_Jbk(ByVal Grid As AEC_GRID)
+
+        Dim i As Integer
+
+        For i = 0 To 1
+            Grid.Columns.Add(New DataGridViewTextBoxColumn)
+            Grid.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
+            Grid.Columns(i).Width = 85
+        Next i
+        Grid.Columns(0).HeaderText = "X(m)"
+        Grid.Columns(1).HeaderText = "Y(m)"
+        ' xx, yy は51個なので50行で収まる
+        Grid.RowCount = 50
+
+    End Sub
+    '------------------------------------------------------------------------------------------
     ' 処理概要  : グリッドコントロールにデータを設定する
     ' 引数      : Grid = 対象のグリッドコントロール
     '------------------------------------------------------------------------------------------
-    Private Sub Set_Grid_Jbk_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Jbk_Data(ByVal Grid As AEC_GRID)
 
         Dim i As Integer
 
@@ -220,14 +239,14 @@ Public Class FrmM_JbkSgn
             Grid.Rows(i).Cells(1).Value = ""
         Next i
 
-        Grid.GARDENIA_RowCount = NORNELOR.jbk.np
+        Grid.AEC_RowCount = NORNELOR.jbk.np
 
     End Sub
     '------------------------------------------------------------------------------------------
     ' 処理概要  : グリッドコントロールからデータを取得する
     ' 引数      : Grid = 対象のグリッドコントロール
     '------------------------------------------------------------------------------------------
-    Private Sub Get_Grid_Jbk_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_Jbk_Data(ByVal Grid As AEC_GRID)
 
         Dim i As Integer
         Dim flg As Integer

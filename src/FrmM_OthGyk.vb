@@ -204,10 +204,29 @@ Partial Public Class FrmM_OthGyk
     End Function
 
     ''' <summary>
+    ''' 集中荷重グリッドの列（名称、常時・地震時・津波時の水平力と作用位置）と行をセットする
+    ''' </summary>
+    Private Sub Set_Grid_Gyk_Bh(ByVal Grid As AEC_GRID)
+        Dim i As Integer
+
+        For i = 0 To 6
+            Grid.Columns.Add(New DataGridViewTextBoxColumn)
+            Grid.Columns(i).Width = 82
+        Next i
+        Grid.Columns(0).Width = 236
+        Grid.RowHeadersVisible = False
+        Grid.ColumnHeadersVisible = False
+        ' 4潮位 × →← の8行（gname は8個）
+        Grid.RowTemplate.Height = 21
+        Grid.RowCount = 8
+
+    End Sub
+
+    ''' <summary>
     ''' グリッド項目設定
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub Set_Grid_Gyk_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Gyk_Data(ByVal Grid As AEC_GRID)
         Dim WD_GX As Integer
         Dim WD_GY As Integer
         Dim i As Integer
@@ -223,11 +242,11 @@ Partial Public Class FrmM_OthGyk
                 ' A b_case of 0 locks both the force cell and the position cell for that tide and
                 ' case.
                 If NORNELOR.khn.b_case(i, j) = 0 Then
-                    Grid.GARDENIA_Cell_ReadOnly(WD_GX + 1, WD_GY) = True
-                    Grid.GARDENIA_Cell_ReadOnly(WD_GX + 2, WD_GY) = True
+                    Grid.AEC_Cell_ReadOnly(WD_GX + 1, WD_GY) = True
+                    Grid.AEC_Cell_ReadOnly(WD_GX + 2, WD_GY) = True
                 Else
-                    Grid.GARDENIA_Cell_ReadOnly(WD_GX + 1, WD_GY) = False
-                    Grid.GARDENIA_Cell_ReadOnly(WD_GX + 2, WD_GY) = False
+                    Grid.AEC_Cell_ReadOnly(WD_GX + 1, WD_GY) = False
+                    Grid.AEC_Cell_ReadOnly(WD_GX + 2, WD_GY) = False
                 End If
             Next
         Next
@@ -250,7 +269,7 @@ Partial Public Class FrmM_OthGyk
     ''' グリッド項目読込み
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub Get_Grid_Gyk_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_Gyk_Data(ByVal Grid As AEC_GRID)
         Dim i As Integer
         Dim j As Integer
 
@@ -368,7 +387,7 @@ Partial Public Class FrmM_OthGyk
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub GridofGryk_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles GridofGryk00.CellEndEdit
-        Dim Grid As GARDENIA_GRID = sender
+        Dim Grid As AEC_GRID = sender
         Dim Str As String
         Dim iRow As Integer
         Dim iCol As Integer

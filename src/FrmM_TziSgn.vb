@@ -110,8 +110,8 @@ Public Class FrmM_TziSgn
 
         ' Mode 0 applies only when both sw_kjn and sw_BKS are 0. Every other combination uses mode
         ' 1.
-        If khn.sw_kjn = 0 Then
-            If khn.sw_BKS = 0 Then  ' 法区分 - ＢＫ
+        If NORNELOR.khn.sw_kjn = 0 Then
+            If NORNELOR.khn.sw_BKS = 0 Then  ' 法区分 - ＢＫ
                 sw = 0
             Else                    ' 法区分 - ＳＩ
                 sw = 1
@@ -157,36 +157,36 @@ Public Class FrmM_TziSgn
         ' The two panels overlap, and Set_Opt_gm_Tzd_Enabled shows only one of them at a time.
         Pnl_gm0306.Location = Pnl_gm0307.Location
 
-        Txt_gm0300.Text = Format(Tai.tdist, "#0.000")
-        Txt_gm0301.Text = Format(Tai.tymsu, "#0")
+        Txt_gm0300.Text = Format(NORNELOR.Tai.tdist, "#0.000")
+        Txt_gm0301.Text = Format(NORNELOR.Tai.tymsu, "#0")
 
         For bw = 0 To 2
-            Txt_gm03(bw + 2).Text = Format(Tai.sgmT(bw), "##0.0")
-            Txt_gm03(bw + 5).Text = Format(Tai.sgmH(bw), "##0.0")
+            Txt_gm03(bw + 2).Text = Format(NORNELOR.Tai.sgmT(bw), "##0.0")
+            Txt_gm03(bw + 5).Text = Format(NORNELOR.Tai.sgmH(bw), "##0.0")
         Next
         For bw = 0 To 5
-            Txt_gm03(bw + 8).Text = Format(Tai.sgsT(bw), "##0.0")
+            Txt_gm03(bw + 8).Text = Format(NORNELOR.Tai.sgsT(bw), "##0.0")
         Next
 
         For bw = 0 To 1
             ' swTr(0) picks option 12 (value 0) or 13 (value 1), and swTr(1) picks 14 or 15. For
             ' example, swTr(1)=1 gives 1+2+12 = 15.
-            Opt_gm03(Tai.swTr(bw) + 2 * bw + 12).Checked = True
+            Opt_gm03(NORNELOR.Tai.swTr(bw) + 2 * bw + 12).Checked = True
         Next
 
-        Opt_gm03(Tai.sw_TysTyk + 16).Checked = True
+        Opt_gm03(NORNELOR.Tai.sw_TysTyk + 16).Checked = True
 
         ' The wale list is rebuilt from Hrs and then checked from Tai.Hrs.sw.
         Call Set_List_Hara_Okos(1)
 
         ''タイ材種類
-        Opt_gm03(Tai.tai_sw + 0).Checked = True
+        Opt_gm03(NORNELOR.Tai.tai_sw + 0).Checked = True
 
         ''タイ材種類 タイロッド
-        Opt_gm03(Tai.tirdd_sw + 4).Checked = True
+        Opt_gm03(NORNELOR.Tai.tirdd_sw + 4).Checked = True
 
         ''腹起し材設置間隔
-        Opt_gm03(Tai.tdist_sw + 10).Checked = True
+        Opt_gm03(NORNELOR.Tai.tdist_sw + 10).Checked = True
 
         ' These are called directly because setting Checked on an option that is already checked
         ' raises no CheckedChanged event.
@@ -205,17 +205,17 @@ Public Class FrmM_TziSgn
         Dim sw As Integer
         Dim bw As Integer
         ''タイ材諸元
-        Tai.tdist = Val(Txt_gm0300.Text)
+        NORNELOR.Tai.tdist = Val(Txt_gm0300.Text)
         ' Val returns 0 for empty or non-numeric text. The on-screen note says 0.0 means the value
         ' is set from the material.
-        Tai.tymsu = Val(Txt_gm0301.Text)
+        NORNELOR.Tai.tymsu = Val(Txt_gm0301.Text)
 
         For bw = 0 To 2
-            Tai.sgmT(bw) = Val(Txt_gm03(bw + 2).Text)
-            Tai.sgmH(bw) = Val(Txt_gm03(bw + 5).Text)
+            NORNELOR.Tai.sgmT(bw) = Val(Txt_gm03(bw + 2).Text)
+            NORNELOR.Tai.sgmH(bw) = Val(Txt_gm03(bw + 5).Text)
         Next
         For bw = 0 To 5
-            Tai.sgsT(bw) = Val(Txt_gm03(bw + 8).Text)
+            NORNELOR.Tai.sgsT(bw) = Val(Txt_gm03(bw + 8).Text)
         Next
 
         Call Get_List_Hroks_Data(ChkLst_gm02H)
@@ -223,19 +223,19 @@ Public Class FrmM_TziSgn
         ' If no option in a group is checked, the stored value is left unchanged.
         For bw = 0 To 3
             If Opt_gm03(bw + 0).Checked = True Then
-                Tai.tai_sw = bw
+                NORNELOR.Tai.tai_sw = bw
             End If
         Next
 
         For bw = 0 To 5
             If Opt_gm03(bw + 4).Checked = True Then
-                Tai.tirdd_sw = bw
+                NORNELOR.Tai.tirdd_sw = bw
             End If
         Next
 
         For bw = 0 To 1
             If Opt_gm03(bw + 10).Checked = True Then
-                Tai.tdist_sw = bw
+                NORNELOR.Tai.tdist_sw = bw
             End If
         Next
 
@@ -243,16 +243,16 @@ Public Class FrmM_TziSgn
             ' For each pair, only the first option (12 or 14) stores 0. Any other state, including
             ' neither option checked, stores 1.
             If Opt_gm03(bw * 2 + 12).Checked = True Then
-                Tai.swTr(bw) = 0
+                NORNELOR.Tai.swTr(bw) = 0
             Else
-                Tai.swTr(bw) = 1
+                NORNELOR.Tai.swTr(bw) = 1
             End If
         Next
 
         ' If neither option is checked, sw_TysTyk keeps its previous value.
         For bw = 0 To 1
             If Opt_gm03(bw + 16).Checked = True Then
-                Tai.sw_TysTyk = bw
+                NORNELOR.Tai.sw_TysTyk = bw
                 Exit For
             End If
         Next
@@ -272,38 +272,38 @@ Public Class FrmM_TziSgn
         ' are compared exactly after Val.
         sw = 0
         ''タイ材
-        If Tai.tdist <> CDY.Tai.tdist Then : sw = -1 : End If
-        If Tai.tymsu <> CDY.Tai.tymsu Then : sw = -1 : End If
+        If NORNELOR.Tai.tdist <> CDY.Tai.tdist Then : sw = -1 : End If
+        If NORNELOR.Tai.tymsu <> CDY.Tai.tymsu Then : sw = -1 : End If
 
         For bw = 0 To 2
-            If Tai.sgmT(bw) <> CDY.Tai.sgmT(bw) Then : sw = -1 : End If
-            If Tai.sgmH(bw) <> CDY.Tai.sgmH(bw) Then : sw = -1 : End If
+            If NORNELOR.Tai.sgmT(bw) <> CDY.Tai.sgmT(bw) Then : sw = -1 : End If
+            If NORNELOR.Tai.sgmH(bw) <> CDY.Tai.sgmH(bw) Then : sw = -1 : End If
         Next
 
         For bw = 0 To 5
-            If Tai.sgsT(bw) <> CDY.Tai.sgsT(bw) Then : sw = -1 : End If
+            If NORNELOR.Tai.sgsT(bw) <> CDY.Tai.sgsT(bw) Then : sw = -1 : End If
         Next
 
         For bw = 0 To 1
-            If Tai.swTr(bw) <> CDY.Tai.swTr(bw) Then : sw = -1 : End If
+            If NORNELOR.Tai.swTr(bw) <> CDY.Tai.swTr(bw) Then : sw = -1 : End If
         Next
 
-        If Tai.sw_TysTyk <> CDY.Tai.sw_TysTyk Then : sw = -1 : End If
+        If NORNELOR.Tai.sw_TysTyk <> CDY.Tai.sw_TysTyk Then : sw = -1 : End If
 
         'タイ材種類
-        If Tai.tai_sw <> CDY.Tai.tai_sw Then : sw = -1 : End If
+        If NORNELOR.Tai.tai_sw <> CDY.Tai.tai_sw Then : sw = -1 : End If
         'タイ材種類 タイロッド
-        If Tai.tirdd_sw <> CDY.Tai.tirdd_sw Then : sw = -1 : End If
+        If NORNELOR.Tai.tirdd_sw <> CDY.Tai.tirdd_sw Then : sw = -1 : End If
         '腹起し材設置間隔
-        If Tai.tdist_sw <> CDY.Tai.tdist_sw Then : sw = -1 : End If
+        If NORNELOR.Tai.tdist_sw <> CDY.Tai.tdist_sw Then : sw = -1 : End If
         ''腹起し材
-        If Hrs.count <> CDY.Hrs.count Then
+        If NORNELOR.Hrs.count <> CDY.Hrs.count Then
             sw = -1
         Else
             ' The loop is inclusive because index 0 holds the select-all row, so sw runs from 0 to
             ' count.
-            For bw = 0 To Hrs.count
-                If Tai.Hrs.sw(bw) <> CDY.Tai.Hrs.sw(bw) Then : sw = -1 : End If
+            For bw = 0 To NORNELOR.Hrs.count
+                If NORNELOR.Tai.Hrs.sw(bw) <> CDY.Tai.Hrs.sw(bw) Then : sw = -1 : End If
             Next
         End If
 
@@ -311,9 +311,9 @@ Public Class FrmM_TziSgn
         For bw = 0 To 3
             ' This is inclusive for the same reason: sw(0) is the select-all flag and sw(1..count)
             ' are the sections.
-            Dim no As Integer = Tzi(bw).count
+            Dim no As Integer = NORNELOR.Tzi(bw).count
             For j = 0 To no
-                If Tai.Tz(bw).sw(j) <> CDY.Tai.Tz(bw).sw(j) Then : sw = -1 : End If
+                If NORNELOR.Tai.Tz(bw).sw(j) <> CDY.Tai.Tz(bw).sw(j) Then : sw = -1 : End If
             Next
         Next
 
@@ -334,8 +334,8 @@ Public Class FrmM_TziSgn
 
         Lst.Items.Add("    全選択")
         ' Item 0 is the select-all row, so section nm(bw) sits at row bw+1.
-        For bw = 0 To Tzi(sw).count - 1
-            Lst.Items.Add(Tzi(sw).nm(bw))
+        For bw = 0 To NORNELOR.Tzi(sw).count - 1
+            Lst.Items.Add(NORNELOR.Tzi(sw).nm(bw))
         Next bw
     End Sub
 
@@ -349,8 +349,8 @@ Public Class FrmM_TziSgn
         ' Row 0 is selected so that the handler call below treats this as a select-all click.
         Lst.SelectedIndex = 0
 
-        For bw = 1 To Tzi(sw).count
-            If Tai.Tz(sw).sw(bw) <> 0 Then
+        For bw = 1 To NORNELOR.Tzi(sw).count
+            If NORNELOR.Tai.Tz(sw).sw(bw) <> 0 Then
                 Lst.SetItemChecked(bw, True)
             Else
                 Lst.SetItemChecked(bw, False)
@@ -360,7 +360,7 @@ Public Class FrmM_TziSgn
         ' The select-all row is applied last. When it is set, the handler copies its checked state
         ' to every row, overriding the per-item values set above.
         bw = 0
-        If Tai.Tz(sw).sw(bw) <> 0 Then
+        If NORNELOR.Tai.Tz(sw).sw(bw) <> 0 Then
             Lst.SetItemChecked(bw, True)       ' 全選択
             ChkLst_gm02_SelectedValueChanged(Lst, dmye)
         Else
@@ -383,9 +383,9 @@ Public Class FrmM_TziSgn
         ' writes nothing.
         For bw = 0 To Lst.Items.Count - 1
             If Lst.GetItemChecked(bw) = False Then
-                Tai.Tz(sw).sw(bw) = 0
+                NORNELOR.Tai.Tz(sw).sw(bw) = 0
             Else
-                Tai.Tz(sw).sw(bw) = 1
+                NORNELOR.Tai.Tz(sw).sw(bw) = 1
             End If
         Next
 
@@ -412,8 +412,8 @@ Public Class FrmM_TziSgn
 
         Lst.Items.Clear()
         Lst.Items.Add("                 全 選 択")
-        For bw = 0 To Hrs.count - 1
-            Lst.Items.Add(Hrs.nam(bw))
+        For bw = 0 To NORNELOR.Hrs.count - 1
+            Lst.Items.Add(NORNELOR.Hrs.nam(bw))
         Next bw
     End Sub
 
@@ -426,8 +426,8 @@ Public Class FrmM_TziSgn
 
         Lst.SelectedIndex = 0
 
-        For bw = 1 To Hrs.count
-            If Tai.Hrs.sw(bw) <> 0 Then
+        For bw = 1 To NORNELOR.Hrs.count
+            If NORNELOR.Tai.Hrs.sw(bw) <> 0 Then
                 Lst.SetItemChecked(bw, True)
             Else
                 Lst.SetItemChecked(bw, False)
@@ -435,7 +435,7 @@ Public Class FrmM_TziSgn
         Next bw
 
         bw = 0
-        If Tai.Hrs.sw(bw) <> 0 Then
+        If NORNELOR.Tai.Hrs.sw(bw) <> 0 Then
             Lst.SetItemChecked(bw, True)       ' 全選択
             ChkLst_gm02_SelectedValueChanged(Lst, dmye)
         Else
@@ -452,9 +452,9 @@ Public Class FrmM_TziSgn
 
         For bw = 0 To Lst.Items.Count - 1
             If Lst.GetItemChecked(bw) = False Then
-                Tai.Hrs.sw(bw) = 0
+                NORNELOR.Tai.Hrs.sw(bw) = 0
             Else
-                Tai.Hrs.sw(bw) = 1
+                NORNELOR.Tai.Hrs.sw(bw) = 1
             End If
         Next
 
@@ -524,8 +524,8 @@ Public Class FrmM_TziSgn
     Private Sub Set_Opt_gm_Tzr_Enabled()
         Dim sw As Integer
 
-        If khn.sw_kjn = 0 Then
-            If khn.sw_BKS = 0 Then  ' 法区分 - ＢＫ
+        If NORNELOR.khn.sw_kjn = 0 Then
+            If NORNELOR.khn.sw_BKS = 0 Then  ' 法区分 - ＢＫ
                 sw = 0
             Else                    ' 法区分 - ＳＩ
                 sw = 1

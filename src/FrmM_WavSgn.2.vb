@@ -139,7 +139,7 @@ Partial Public Class FrmM_WavSgn
         j = 0
         Opt_Wv(i, j) = Opt_gm0520 '主要潮位選択用
         Txt_Wv(i, j) = Txt_gm0510 '主要潮位選択表示用
-        Pnl_Wv(i, j) = Pnl_gm0500  '主要潮位選択表示枠
+        Pnl_Wv(i, j) = Pnl_gm0510  '主要潮位選択表示枠
 
         j = j + 1
         Opt_Wv(i, j) = Opt_gm0521 '主要潮位選択用

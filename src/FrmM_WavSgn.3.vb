@@ -285,6 +285,86 @@ Partial Public Class FrmM_WavSgn
     End Sub
 
     ''' <summary>
+    ''' 合田式の波条件グリッドの列と行をセットする。選択列の項目は Get_Grid_Wave_Data_Goda が比較する文字列
+    ''' </summary>
+    ''' <param name="n">行数（潮位数）</param>
+    Private Sub Set_Grid_Wave_Goda(ByVal Grid As AEC_GRID, ByVal n As Integer)
+        Dim Hd() As String = {"砕波の影響", "設計波高H(m)", "波長の計算方法", "周期T(s)", "波長L(m)", "入射角β(度)", "検討", "考慮", _
+                              "hbでの地盤高(m)", "補正係数λ0", "補正係数の計算方法", "補正係数λ1", "補正係数λ2", "h0d"}
+        Dim Itm(13)() As String
+        Dim Cmb As DataGridViewComboBoxColumn
+        Dim i As Integer
+
+        Itm(0) = {"受けず", "受ける"}
+        Itm(2) = {"Ｔ→Ｌ", "直接入力"}
+        Itm(6) = {"検討する", "検討せず"}
+        Itm(7) = {"考慮する", "考慮せず"}
+        Itm(10) = {"直接入力", "標準", "消波被覆"}
+        For i = 0 To 13
+            If Itm(i) Is Nothing Then
+                Grid.Columns.Add(New DataGridViewTextBoxColumn)
+            Else
+                Cmb = New DataGridViewComboBoxColumn
+                Cmb.Items.AddRange(Itm(i))
+                Grid.Columns.Add(Cmb)
+            End If
+            Grid.Columns(i).HeaderText = Hd(i)
+            Grid.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
+        Next i
+        Grid.RowCount = n
+
+    End Sub
+
+    ''' <summary>
+    ''' 黒田式・広井式の波条件グリッドの列と行をセットする。選択列の項目は Get_Grid_Wave_Data_KroHro が比較する文字列
+    ''' </summary>
+    ''' <param name="n">行数（潮位数）</param>
+    Private Sub Set_Grid_Wave_KroHro(ByVal Grid As AEC_GRID, ByVal n As Integer)
+        Dim Hd() As String = {"有義波高H1/3(m)", "設計波高H(m)", "波長の計算方法", "周期T(s)", "波長L(m)", "入射角β(度)", "検討", "考慮"}
+        Dim Itm(7)() As String
+        Dim Cmb As DataGridViewComboBoxColumn
+        Dim i As Integer
+
+        Itm(2) = {"Ｔ→Ｌ", "直接入力"}
+        Itm(6) = {"検討する", "検討せず"}
+        Itm(7) = {"考慮する", "考慮せず"}
+        For i = 0 To 7
+            If Itm(i) Is Nothing Then
+                Grid.Columns.Add(New DataGridViewTextBoxColumn)
+            Else
+                Cmb = New DataGridViewComboBoxColumn
+                Cmb.Items.AddRange(Itm(i))
+                Grid.Columns.Add(Cmb)
+            End If
+            Grid.Columns(i).HeaderText = Hd(i)
+            Grid.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
+        Next i
+        Grid.RowCount = n
+
+    End Sub
+
+    ''' <summary>
+    ''' 波力の直接入力グリッドの列と行をセットする
+    ''' </summary>
+    Private Sub Set_Grid_Wave_GPow(ByVal Grid As AEC_GRID)
+        Dim Hd() As String = {"xi(m)", "qi(kN/m²)", "xj(m)", "qj(kN/m²)"}
+        Dim i As Integer
+
+        For i = 0 To 3
+            Grid.Columns.Add(New DataGridViewTextBoxColumn)
+            Grid.Columns(i).HeaderText = Hd(i)
+            Grid.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
+            Grid.Columns(i).Width = 85
+        Next i
+        ' GK の各配列は11個
+        Grid.RowCount = 11
+        For i = 0 To Grid.RowCount - 1
+            Grid.Rows(i).HeaderCell.Value = CStr(i + 1)
+        Next i
+
+    End Sub
+
+    ''' <summary>
     ''' Copies the working arrays into lst_n and fills the grid from that copy. The clones mean NORNELOR
     ''' is not changed until Get_Grid_Wave_Data writes the values back.
     ''' </summary>

@@ -102,7 +102,7 @@ Partial Public Class FrmM_WavSgn
 
     '-----------------------------
     Private Sub GridofWave2_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles GridofWave2.CellLeave
-        Dim Grid_c As GARDENIA_GRID
+        Dim Grid_c As AEC_GRID
         Grid_c = sender
         ' The preview in picture 2 is redrawn from the grid on entering, leaving and finishing an
         ' edit.
@@ -110,13 +110,13 @@ Partial Public Class FrmM_WavSgn
     End Sub
 
     Private Sub GridofWave2_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles GridofWave2.CellEnter
-        Dim Grid_c As GARDENIA_GRID
+        Dim Grid_c As AEC_GRID
         Grid_c = sender
         Draw_Nmi.Draw_Hatsu_nn(Pic_bm(2), Pic_gm(2), Grid_c, 1.25)
     End Sub
 
     Private Sub GridofWave2_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles GridofWave2.CellEndEdit
-        Dim Grid_c As GARDENIA_GRID
+        Dim Grid_c As AEC_GRID
         Grid_c = sender
         Draw_Nmi.Draw_Hatsu_nn(Pic_bm(2), Pic_gm(2), Grid_c, 1.25)
     End Sub

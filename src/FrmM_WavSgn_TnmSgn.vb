@@ -83,6 +83,31 @@ Public Class FrmM_WavSgn_TnmSgn
     End Sub
 
 
+    ''' <summary>
+    ''' 津波データをコントロールへセットする（GetTabData_Tnm の逆）
+    ''' </summary>
+    ''' <param name="nLvl">この津波ケースを持つ潮位の数</param>
+    ''' <param name="swLvl">潮位毎の有無（0:なし）</param>
+    Public Sub SetTabData_Tnm(ByVal nLvl As Integer, ByVal swLvl() As Integer)
+        Dim i, j As Integer
+
+        '有効な潮位のタブページのみ表示する（Tag は frmTns のインデックス）
+        Tab_Tnm00.TabPages.Clear()
+        For i = 0 To 3
+            Tab_PgT(i).Tag = i
+            frmTns(i).SetTabData_Tnm(nIndex, NORNELOR.khn.sw_Twd <> 0)
+            If swLvl(i) <> 0 Then Tab_Tnm00.TabPages.Add(Tab_PgT(i))
+        Next
+
+        '作用上限高・下限高
+        For i = 0 To 1
+            For j = 0 To 1
+                Opt_Wv(i * 4 + j * 2 + NORNELOR.Njk.htg(i + nIndex * 2 + 2).hts_sw(j)).Checked = True
+                Txt_Wv(i * 2 + j).Text = Format(NORNELOR.Njk.htg(i + nIndex * 2 + 2).hts_ps(j), "#0.000")
+            Next
+        Next
+    End Sub
+
     Public Sub GetTabData_Tnm()
         For i = 0 To 3
             frmTns(i).GetTabData_Tnm(nIndex)

@@ -135,6 +135,32 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
+    ''' 検討潮位グリッドの列（名称・検討潮位・中詰水位と6つの検討ケースの画像チェック）と4行をセットする
+    ''' </summary>
+    Private Sub Set_Grid_Joken(ByVal Grid As AEC_GRID)
+        Dim i As Integer
+
+        For i = 0 To 2
+            Grid.Columns.Add(New DataGridViewTextBoxColumn)
+        Next i
+        For i = 3 To 8
+            Grid.Columns.Add(New DataGridViewImageColumn)
+            Grid.Columns(i).Width = 39
+            Grid.Img_Val_False(i) = ImageList1.Images(0)   '画像（OFF）
+            Grid.Img_Val_True(i) = ImageList1.Images(1)    '画像（ON）
+            Grid.Img_Enb_False(i) = ImageList1.Images(0)   '画像（ON 無効時）
+        Next i
+        Grid.Columns(0).Width = 131
+        Grid.Columns(1).Width = 67
+        Grid.Columns(2).Width = 67
+        Grid.RowHeadersVisible = False
+        Grid.ColumnHeadersVisible = False
+        Grid.RowTemplate.Height = 26
+        Grid.RowCount = 4
+
+    End Sub
+
+    ''' <summary>
     ''' Rows 0 to 3 and columns 0 to 8 must exist. The two values show three decimals, e.g. 0.2 as
     ''' 0.200.
     ''' </summary>

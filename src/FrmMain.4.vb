@@ -250,12 +250,12 @@ Partial Public Class FrmMain
 
     Private Sub GridofJoken_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles GridofJoken.CellEndEdit
 
-        Dim GD As GARDENIA_GRID
+        Dim GD As AEC_GRID
         Dim ValTemp As String
         Dim Ircd As Integer
         Dim Icol As Integer
 
-        GD = DirectCast(sender, GARDENIA_GRID)
+        GD = DirectCast(sender, AEC_GRID)
         Ircd = e.RowIndex
         Icol = e.ColumnIndex
 
@@ -431,13 +431,13 @@ Partial Public Class FrmMain
 
     Private Sub GridofGryk_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
 
-        Dim GD As GARDENIA_GRID
+        Dim GD As AEC_GRID
         Dim ValTemp As String
         Dim Ircd As Integer
         Dim Icol As Integer
         Dim Idx As Integer
 
-        GD = DirectCast(sender, GARDENIA_GRID)
+        GD = DirectCast(sender, AEC_GRID)
         Ircd = e.RowIndex
 
         Icol = e.ColumnIndex
@@ -462,7 +462,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub Enabled_Tab_Cntrl(ByVal Grid As GARDENIA_GRID)
+    Private Sub Enabled_Tab_Cntrl(ByVal Grid As AEC_GRID)
 
         Dim MojiCount As Integer = 0
         Dim BtnCount(2) As Integer
@@ -499,8 +499,8 @@ Partial Public Class FrmMain
 
     Private Sub GridofJoken_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles GridofJoken.CellClick
 
-        Dim Grid As GARDENIA_GRID
-        Grid = DirectCast(sender, GARDENIA_GRID)
+        Dim Grid As AEC_GRID
+        Grid = DirectCast(sender, AEC_GRID)
 
         Enabled_Tab_Cntrl(Grid)
 

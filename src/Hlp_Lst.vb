@@ -12,6 +12,7 @@ Module Hlp_Lst
     ''' string means no associated program was found.
     ''' </summary>
     Public Function FindExecutableFile(ByVal fileName As String) As String
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return String.Empty 'shell32 が無い（Mono）
         Dim sb As New System.Text.StringBuilder(255)
         If FindExecutable(fileName, Nothing, sb) <=
         32 Then

@@ -1,0 +1,147 @@
+''' <summary>
+''' 起動と主画面のファイル操作：.dbz の保存→新規→開く、新規、最近使ったファイル、ドラッグ＆ドロップ、入力エラー画面
+''' </summary>
+Public Class StartupTests
+
+    ' 起動処理のパス設定の後に主画面（既定インスタンス）を作り、Load と同じタイトルで新規にする。
+    ' Load 自体はライセンスのメッセージを出して止まるので通さない。
+    Private Shared Function Main_Form() As FrmMain
+        basMain.Set_SysPath()
+        Dim f As FrmMain = BRARENIX.My.MyProject.Forms.FrmMain
+        frmMainName = "二重矢板式防波堤 Ver" & SYSTEM_VER & " - "
+        nornelor_newName = frmMainName & "無題"
+        FState.Dirty = 0
+        File_Open_New()
+        Return f
+    End Function
+
+    Private Shared Function Temp_Name(ByVal name As String) As String
+        Return Path.Combine(Path.GetTempPath(), "StartupTests_" & name)
+    End Function
+
+    ' 次に開くモーダルの画面（メッセージボックス）を閉じる
+    Private Shared Sub Close_Next_Dialog()
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each fm As Form In Application.OpenForms
+                                   If fm.Modal Then
+                                       t.Stop() : fm.Close()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub Dbz_SaveNewOpen_RoundTripWithAddedSections()
+        Main_Form()
+        Dim dbz As String = Temp_Name("rt.dbz")
+        NORNELOR.khn.gname = "往復テスト"
+        NORNELOR.Cal.sw_Marume = 0          '版番号 15006 以下で読むと 1 になる
+        With NORNELOR.Nya
+            .nm(.count) = "追加矢板X" : .W(.count) = 600 : .II(.count) = 32000 : .ZZ(.count) = 1500 : .dsw(.count) = 1 : .count += 1
+        End With
+        With NORNELOR.Hrs
+            .hnm(.count) = "追加腹起Y" : .H(.count) = 300 : .B(.count) = 300 : .ii(.count) = 20000 : .zz(.count) = 1300 : .dsw(.count) = 1 : .count += 1
+        End With
+        File_SaveData(dbz, 1, 0)
+
+        File_Open_New()
+        Assert.Equal(KNy.count, NORNELOR.Nya.count)
+        File_Open(1, dbz)
+
+        Assert.Equal("往復テスト", NORNELOR.khn.gname)
+        Assert.Equal(0, NORNELOR.Cal.sw_Marume)
+        Assert.Equal(KNy.count + 1, NORNELOR.Nya.count)
+        Assert.Equal("追加矢板X", NORNELOR.Nya.nm(KNy.count))
+        Assert.Equal(32000.0, NORNELOR.Nya.II(KNy.count))
+        Assert.Equal(KHS.count + 1, NORNELOR.Hrs.count)
+        Assert.Equal("追加腹起Y", NORNELOR.Hrs.hnm(KHS.count))
+    End Sub
+
+    <Fact>
+    Public Sub New_ResetsData()
+        Dim f As FrmMain = Main_Form()
+        NORNELOR.khn.gname = "変更"
+        NORNELOR.khn.ti_tnb = 5.5
+        NORNELOR.Nya.dsw(NORNELOR.Nya.count) = 1 : NORNELOR.Nya.count += 1
+        f.Text = frmMainName & "abc"
+
+        File_Open_New()
+
+        Assert.Equal("", NORNELOR.khn.gname)
+        Assert.Equal(0.0, NORNELOR.khn.ti_tnb)
+        Assert.Equal(KNy.count, NORNELOR.Nya.count)
+        Assert.Equal(nornelor_newName, f.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RecentFiles_NewestFirst_MissingFileLeavesList()
+        Dim f As FrmMain = Main_Form()
+        Try
+            DeleteSetting(ThisApp, ThisKey)
+        Catch ex As Exception
+        End Try
+        Dim a As String = Temp_Name("a.dbz"), b As String = Temp_Name("b.dbz"), c As String = Temp_Name("c.dbz")
+        File.WriteAllText(a, "") : File.WriteAllText(c, "") : File.Delete(b)
+
+        UpdateFileMenu(a) : UpdateFileMenu(b) : UpdateFileMenu(c)
+        Assert.Equal(New String() {c, b, a}, {RecentFile(1).Text, RecentFile(2).Text, RecentFile(3).Text})
+        UpdateFileMenu(a)
+        Assert.Equal(New String() {a, c, b}, {RecentFile(1).Text, RecentFile(2).Text, RecentFile(3).Text})
+
+        '移動・削除されたファイル：「を開けません」の後、一覧から消える
+        Close_Next_Dialog()
+        f.MenuItem_RecentFile03.PerformClick()
+        Assert.Equal(New String() {a, c, ""}, {RecentFile(1).Text, RecentFile(2).Text, RecentFile(3).Text})
+        Assert.False(RecentFile(3).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub RecentFiles_LastEntryMissing_MenuEmpties()
+        Dim f As FrmMain = Main_Form()
+        Try
+            DeleteSetting(ThisApp, ThisKey)
+        Catch ex As Exception
+        End Try
+        Dim b As String = Temp_Name("b.dbz")
+        File.Delete(b)
+        UpdateFileMenu(b)
+
+        Close_Next_Dialog()
+        f.MenuItem_RecentFile01.PerformClick()
+        Assert.Equal("", RecentFile(1).Text)
+        Assert.False(RecentFile(1).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub DragDrop_OpensDroppedFile()
+        Dim f As FrmMain = Main_Form()
+        Dim dbz As String = Temp_Name("drop.dbz")
+        NORNELOR.khn.gname = "ドロップ"
+        File_SaveData(dbz, 1, 0)
+        File_Open_New()
+        Custom_DragEvent.AddHandlerToDragEvent(f)        'Load と同じ
+
+        Dim ev As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {dbz}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {ev})
+
+        Assert.Equal("ドロップ", NORNELOR.khn.gname)
+        Assert.Equal(frmMainName & NORNELOR_TKTL, f.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FrmError_ShowsInputErrorFromChkData()
+        Main_Form()
+        '新規データは標高がすべて 0：上部工天端高とタイ材取付点高が同じ値
+        Assert.Equal(1, Chk_Err_Data.Chk_Data())
+
+        Dim fe As frmError = BRARENIX.My.MyProject.Forms.frmError
+        fe.Show()
+        Assert.Equal("【基本条件】－条件その１", fe.LblErTitl.Text)
+        Assert.Equal(New String() {"次の形状寸法で同じ値が入力されています", "上部工天端高=タイ材取付点高"}, fe.Txt_ErMsg.Lines)
+        fe.Close()
+    End Sub
+
+End Class
