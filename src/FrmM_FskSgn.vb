@@ -293,6 +293,7 @@ Public Class FrmM_FskSgn
         Grid.ColumnHeadersVisible = False
         Grid.RowHeadersWidth = 46
         ' 枠に収まる5行（KYT の各配列は9個）
+        Grid.RowTemplate.Height = 21
         Grid.RowCount = 5
         Wd = 1 + Grid.RowHeadersWidth
         For i = 0 To Grid.ColumnCount - 1
