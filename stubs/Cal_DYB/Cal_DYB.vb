@@ -12,7 +12,7 @@
 '   ケース   潮位 i(0..3) × 列 j(0..5) で b_case(i,j)<>0 のもの。入力画面に出る列に限る
 '            （j=4 は漁港基準 sw_kjn<>0、j=5 はさらに二方向 sw_Twd<>0 のとき）
 '   水深     h = max(k_choi(i) - kt_lvl, 0)                                        [m]
-'   係数     a = hd(i)/max(h,1)（波浪）、snd（地震）、AlphI(2i+j-4)/max(h,1)（津波）。
+'   係数     a = hd(i)/max(h,1)（波浪）、snd（地震）、AlphI(4(j-4)+i)/max(h,1)（津波）。
 '            波の谷・港内側・引波時（j が奇数）は a/2
 '   水平力   P = gnm_w・h²/2・(1 + a)                                              [kN/m]
 '   矢板     M = P・h/3、前列 σ = M/Z（Z = 20000 cm³/m）、後列 0.8σ               [N/mm²]
@@ -173,7 +173,7 @@ Module Cal_DYB
                 Case 2, 3
                     a = snd
                 Case Else
-                    a = Fld(pt + 11 + 14 * (2 * i + j - 4), 0) / Math.Max(h(i), 1)
+                    a = Fld(pt + 11 + 14 * (4 * (j - 4) + i), 0) / Math.Max(h(i), 1)
             End Select
             If j Mod 2 = 1 Then a = a / 2
             Dim e As Integer = If(j < 2, 0, 1)
