@@ -5,15 +5,6 @@
 ''' </summary>
 Public Class CalcTests
 
-    ' 起動処理のパス設定の後に主画面 (既定インスタンス) を作り、新規にする
-    Private Shared Function Main_Form() As FrmMain
-        basMain.Set_SysPath()
-        Dim f As FrmMain = BRARENIX.My.MyProject.Forms.FrmMain
-        FState.Dirty = 0
-        File_Open_New()
-        Return f
-    End Function
-
     ' 計算できる入力。各タブの値は文書データに入れ、基本条件は新規メニューの後と同じくタブを表示し直して画面で入力する。
     ' cases は (潮位, 列) の組で、検討条件の表のセルをクリックして選ぶ
     Private Shared Sub Make_Doc(ByVal f As FrmMain, ByVal ParamArray cases() As Integer)

@@ -3,35 +3,9 @@
 ''' </summary>
 Public Class StartupTests
 
-    ' 起動処理のパス設定の後に主画面（既定インスタンス）を作り、Load と同じタイトルで新規にする。
-    ' Load 自体はライセンスのメッセージを出して止まるので通さない。
-    Private Shared Function Main_Form() As FrmMain
-        basMain.Set_SysPath()
-        Dim f As FrmMain = BRARENIX.My.MyProject.Forms.FrmMain
-        frmMainName = "二重矢板式防波堤 Ver" & SYSTEM_VER & " - "
-        nornelor_newName = frmMainName & "無題"
-        FState.Dirty = 0
-        File_Open_New()
-        Return f
-    End Function
-
     Private Shared Function Temp_Name(ByVal name As String) As String
         Return Path.Combine(Path.GetTempPath(), "StartupTests_" & name)
     End Function
-
-    ' 次に開くモーダルの画面（メッセージボックス）を閉じる
-    Private Shared Sub Close_Next_Dialog()
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each fm As Form In Application.OpenForms
-                                   If fm.Modal Then
-                                       t.Stop() : fm.Close()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
 
     <Fact>
     Public Sub Dbz_SaveNewOpen_RoundTripWithAddedSections()

@@ -4,34 +4,10 @@
 ''' </summary>
 Public Class TabTests
 
-    Friend Shared Ready_Flg As Boolean
-
-    ' FrmMain のコンストラクタと同じ順：表の読込み、NORNELOR 初期化、各タブの Set_Control、腹起し材の複写、
-    ' Load の Set_Lst_Tzi。既定インスタンスの Set_Control は一度だけ（2度目は列が増える）
+    ' 主画面のコンストラクタが各タブの Set_Control と表の読込みを行う
     Friend Shared Sub Ready()
-        Include.NORNELOR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)
-        If Ready_Flg Then Exit Sub
-        Draw_Dan.Set_Brush()
-        Draw_Gmn.Set_Jbk_And_Dos_Brush()
-        NORNELOR.Init()
-        CDY.Init()
+        Main_Form()
         Set_Levels()
-        Include_NYaita.Get_KoYaita_Data()
-        Include_Hroks.Get_Hroks_Data()
-        Include_TaiZai.Get_Taizai_Data()
-        With BRARENIX.My.MyProject.Forms
-            .FrmM_JbkSgn.Set_Control_Jbk()
-            .FrmM_TziSgn.Set_Control_Tzi()
-            .FrmM_FskSgn.Set_Control_Fsk()
-            .FrmM_DosJkn.Set_Control_Dos()
-            .FrmM_OthGyk.Set_Control_Gyk()
-            .FrmM_WavSgn.Set_Control_Wav(Drawing.Color.White)
-            .FrmM_MskDat.Set_Control_Msk()
-            .FrmM_CalJkn.Set_Control_Cal(0, Drawing.Color.SkyBlue)
-            NORNELOR.Hrs.Init() : NORNELOR.Hrs.Copy(KHS)
-            .FrmM_TziSgn.Set_Lst_Tzi()
-        End With
-        Ready_Flg = True
     End Sub
 
     ' 図の縮尺に要る天端高・上部工底面高・海底面高・幅（プログラムでは NewFile.ndy から入る）

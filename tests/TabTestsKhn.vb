@@ -5,22 +5,11 @@ Partial Public Class TabTests
 
     <Fact>
     Public Sub Khn_RoundTrip()
-        Include.NORNELOR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)
+        Ready()
         With BRARENIX.My.MyProject.Forms
-            ' FrmMain のコンストラクタが各タブの Set_Control を行うので、Ready 済みの既定インスタンスは作り直す。
-            ' 起動時と同じく模式図は未表示
-            File_Moshiki_Flg = False
-            If Ready_Flg Then
-                .FrmM_JbkSgn = Nothing : .FrmM_YitSgn = Nothing : .FrmM_TziSgn = Nothing : .FrmM_DosJkn = Nothing : .FrmM_WavSgn = Nothing
-                .FrmM_FskSgn = Nothing : .FrmM_MskDat = Nothing : .FrmM_CalJkn = Nothing : .FrmM_OthGyk = Nothing
-            End If
             Dim m = .FrmMain
-            .FrmM_TziSgn.Set_Lst_Tzi()
-            Ready_Flg = True
-            Set_Levels()
-
             NORNELOR.khn.k_name(0) = "H.H.W.L" : NORNELOR.khn.k_choi(0) = 1.8 : NORNELOR.khn.b_case(0, 1) = 1
-            m.Tool_Bt00.Checked = True
+            m.ToolBL(0) = False : m.Tool_Bt00.Checked = False : m.Tool_Bt00.Checked = True    '新規の後と同じく表示し直す
             Dim g = m.GridofJoken
             Assert.Equal({"H.H.W.L", "1.800"}, {g(0, 0).Value, g(1, 0).Value})
             Assert.Equal({False, True}, {g.ImgValue(0, 3), g.ImgValue(0, 4)})

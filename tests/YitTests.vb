@@ -4,15 +4,6 @@
 ''' </summary>
 Public Class YitTests
 
-    ' 起動処理のパス設定の後に主画面を作り (各タブの Set_Control と表の読込み)、新規にする
-    Private Shared Function Main_Form() As FrmMain
-        basMain.Set_SysPath()
-        Dim f As FrmMain = BRARENIX.My.MyProject.Forms.FrmMain
-        FState.Dirty = 0
-        File_Open_New()
-        Return f
-    End Function
-
     ' 矢板の入力ステップを選んだときと同じくタブを有効にする (無効のままでは中のグループも無効と返る)
     Private Shared Function Yit_Form() As FrmM_YitSgn
         Dim f = BRARENIX.My.MyProject.Forms.FrmM_YitSgn
