@@ -152,6 +152,7 @@ Public Class FrmM_DosJkn
         Grid.ColumnHeadersVisible = False
         Grid.RowHeadersWidth = 48
         ' Ds の各配列は21個
+        Grid.RowTemplate.Height = 21
         Grid.RowCount = 21
         ' 幅は表示列と縦スクロールバーの分
         Wd = 1 + Grid.RowHeadersWidth + SystemInformation.VerticalScrollBarWidth

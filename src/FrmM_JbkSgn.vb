@@ -214,6 +214,7 @@ Public Class FrmM_JbkSgn
         Grid.Columns(0).HeaderText = "X(m)"
         Grid.Columns(1).HeaderText = "Y(m)"
         ' xx, yy は51個なので50行で収まる
+        Grid.RowTemplate.Height = 21
         Grid.RowCount = 50
 
     End Sub

@@ -258,7 +258,7 @@ Partial Public Class FrmM_WavSgn
 
         Dim GW As Double = 1
         For i = 0 To Grid.Columns.Count - 1
-            GW = GW + Grid.Columns(i).Width
+            If Grid.Columns(i).Visible Then GW = GW + Grid.Columns(i).Width
         Next
 
         Dim GH As Double = Grid.ColumnHeadersHeight
@@ -339,6 +339,8 @@ Partial Public Class FrmM_WavSgn
             Grid.Columns(i).HeaderText = Hd(i)
             Grid.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
         Next i
+        Grid.Columns(6).Visible = False '検討（合田式のグリッドと同じく常に非表示）
+        Grid.Columns(7).Visible = False '考慮
         Grid.RowCount = n
 
     End Sub
@@ -357,6 +359,7 @@ Partial Public Class FrmM_WavSgn
             Grid.Columns(i).Width = 85
         Next i
         ' GK の各配列は11個
+        Grid.RowTemplate.Height = 21
         Grid.RowCount = 11
         For i = 0 To Grid.RowCount - 1
             Grid.Rows(i).HeaderCell.Value = CStr(i + 1)

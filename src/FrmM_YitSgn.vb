@@ -298,6 +298,7 @@ Public Class FrmM_YitSgn
             Grid.Columns(bw).SortMode = DataGridViewColumnSortMode.NotSortable
         Next
         Grid.RowHeadersWidth = 46
+        Grid.RowTemplate.Height = 21
         Grid.RowCount = 21
         For bw = 0 To Grid.RowCount - 1
             Grid.Rows(bw).HeaderCell.Value = CStr(bw + 1)

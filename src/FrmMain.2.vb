@@ -236,6 +236,7 @@ Label01:
             If .khn.sw_kzo <> CDY.khn.sw_kzo Then Chk_TabData_Khn = -1
 
             If .khn.ti_tnb <> CDY.khn.ti_tnb Then Chk_TabData_Khn = -1
+            If .khn.yt_tnb <> CDY.khn.yt_tnb Then Chk_TabData_Khn = -1
             If .khn.tn_tei <> CDY.khn.tn_tei Then Chk_TabData_Khn = -1
             If .khn.tn_hba <> CDY.khn.tn_hba Then Chk_TabData_Khn = -1
             If .khn.kt_lvl <> CDY.khn.kt_lvl Then Chk_TabData_Khn = -1

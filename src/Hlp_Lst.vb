@@ -9,10 +9,11 @@ Module Hlp_Lst
 
     ''' <summary>
     ''' FindExecutable returns a value above 32 on success; 32 or less is an error code, so an empty
-    ''' string means no associated program was found.
+    ''' string means no associated program was found. Off Windows (no shell32) the program found is
+    ''' the browser stand-in Browser.exe beside this program.
     ''' </summary>
     Public Function FindExecutableFile(ByVal fileName As String) As String
-        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return String.Empty 'shell32 が無い（Mono）
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return Path.Combine(NORNELOR_PATH, "Browser.exe")
         Dim sb As New System.Text.StringBuilder(255)
         If FindExecutable(fileName, Nothing, sb) <=
         32 Then

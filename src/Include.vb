@@ -915,11 +915,29 @@ Module Include
 
     Public frmMainName As String
 
-    Public Declare Function GetDesktopWindow Lib "user32" () As Integer
+    Private Declare Function GetDesktopWindow32 Lib "user32" Alias "GetDesktopWindow" () As Integer
+    ''' <summary>Off Windows (no user32) there is no desktop window: 0.</summary>
+    Public Function GetDesktopWindow() As Integer
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return 0
+        Return GetDesktopWindow32()
+    End Function
     ''' <summary>
     ''' The ANSI entry point marshals the strings through the system code page, so characters
     ''' outside it cannot reach the file or parameters. A return value above 32 means success.
     ''' </summary>
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    Private Declare Function ShellExecute32 Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    ''' <summary>
+    ''' Off Windows (no shell32) the file or address goes to the program FindExecutableFile finds:
+    ''' 33 when it started, 31 (no associated program) when it did not.
+    ''' </summary>
+    Public Function ShellExecute(ByVal hWnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then Return ShellExecute32(hWnd, lpOperation, lpFile, lpParameters, lpDirectory, nShowCmd)
+        Try
+            Process.Start(FindExecutableFile(lpFile), """" & lpFile & """")
+            Return 33
+        Catch ex As Exception
+            Return 31
+        End Try
+    End Function
     Public ZIP_SW As Integer = 0
 End Module

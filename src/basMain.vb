@@ -16,6 +16,12 @@ Module basMain
 
         'バージョン確認チェック（FormClosed で保存）
         g_VerCheckFlag = CBool(GetSetting("W2Y_BX", "Settings", "VerCheckFlag", "False"))
+        '起動時に最新バージョンをチェック（最新バージョンの確認と同じく、終了コード 3 は更新のため終了）
+        If g_VerCheckFlag Then
+            Dim pr As Process = Process.Start("AutoVerUp.exe")
+            pr.WaitForExit()
+            If pr.ExitCode = 3 Then End
+        End If
 
         My.Forms.frmSplash.Show()
         Application.DoEvents()

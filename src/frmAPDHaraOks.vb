@@ -28,6 +28,7 @@ Public Class frmAPDHaraOks
         Next
         Grid.Columns(0).Width = 150
         Grid.RowHeadersWidth = 46
+        Grid.RowTemplate.Height = 21
     End Sub
 
     ''' <summary>既定の腹起こし材 (dsw=0) の数。既定は追加より前に並ぶ</summary>

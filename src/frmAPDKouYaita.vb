@@ -27,6 +27,7 @@ Public Class frmAPDKouYaita
         Next
         Grid.Columns(0).Width = 130
         Grid.RowHeadersWidth = 46
+        Grid.RowTemplate.Height = 21
     End Sub
 
     ''' <summary>Nya の追加矢板をグリッドに設定する。行の Tag は元の追加矢板の中の位置 (0 から)</summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' 起動と主画面のファイル操作：.dbz の保存→新規→開く、新規、最近使ったファイル、ドラッグ＆ドロップ、入力エラー画面
+''' 起動と主画面のファイル操作：.dbz の保存→新規→開く、新規、最近使ったファイル、ドラッグ＆ドロップ、入力エラー画面、ヘルプ
 ''' </summary>
 Public Class StartupTests
 
@@ -46,6 +46,7 @@ Public Class StartupTests
 
         Assert.Equal("", NORNELOR.khn.gname)
         Assert.Equal(0.0, NORNELOR.khn.ti_tnb)
+        Assert.Equal(10.1, NORNELOR.khn.gnm_w)        '画面に無い水の単位体積重量は新規の文書から
         Assert.Equal(KNy.count, NORNELOR.Nya.count)
         Assert.Equal(nornelor_newName, f.Text)
     End Sub
@@ -116,6 +117,28 @@ Public Class StartupTests
         Assert.Equal("【基本条件】－条件その１", fe.LblErTitl.Text)
         Assert.Equal(New String() {"次の形状寸法で同じ値が入力されています", "上部工天端高=タイ材取付点高"}, fe.Txt_ErMsg.Lines)
         fe.Close()
+    End Sub
+
+    ' ヘルプボタン：関連づけられたブラウザ（Windows 以外ではスタンドイン Browser.exe）に操作説明のページを渡す
+    <Fact>
+    Public Sub HelpButton_StartsBrowserAtManualPage()
+        Dim f As FrmMain = Main_Form()
+        Dim before As New List(Of String)(Directory.GetDirectories("/proc"))
+        f.Tool_Bt00.Checked = True                  '基本条件を表示してからヘルプ
+        f.Bt_Help0000.PerformClick()
+        Dim cmd As String = ""
+        For t As Integer = 1 To 50
+            For Each d As String In Directory.GetDirectories("/proc")
+                Try
+                    Dim c As String = File.ReadAllText(Path.Combine(d, "cmdline")).Replace(ChrW(0), " ")
+                    If c.Contains("Browser.exe") AndAlso Not before.Contains(d) Then cmd = c.Trim() : Process.GetProcessById(CInt(Path.GetFileName(d))).Kill()
+                Catch ex As Exception
+                End Try
+            Next
+            If cmd <> "" Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.EndsWith("操作説明.pdf#page=21", cmd)
     End Sub
 
 End Class

@@ -166,12 +166,12 @@ Public Class TabTests
         Dim click = GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         click.Invoke(g, {New DataGridViewCellEventArgs(1, 0)})
         click.Invoke(g, {New DataGridViewCellEventArgs(0, 1)})
-        ' 港湾基準：内部摩擦角から Nq・Nγ を算定
-        f.Txt_gm0853.Text = "30"
+        ' 港湾基準：内部摩擦角（小数は切捨て）から Nq・Nγ を算定
+        f.Txt_gm0853.Text = "30.6"
         Assert.Equal({"18.401", "15.668"}, {f.Lbl_gm0801.Text, f.Lbl_gm0800.Text})
         f.Get_TabData_Cal()
         Assert.Equal({1, 0}, {NORNELOR.Cal.Cal_sw(0, 1), NORNELOR.Cal.Cal_sw(1, 0)})
-        Assert.Equal(30.0, NORNELOR.Cal.Sj.Fai)
+        Assert.Equal(30.6, NORNELOR.Cal.Sj.Fai)
     End Sub
 
     <Fact>
@@ -216,14 +216,14 @@ Public Class TabTests
         Assert.Equal(NORNELOR.Njk.GK(0).xi.Length, NORNELOR.Njk.GK(0).np)
     End Sub
 
-    ' 港湾基準の支持力係数：0 度で定義され、15～50 度で有限・正・単調増加
+    ' 港湾基準の支持力係数：0 度で定義され、15～50 度で有限・正・1 度ごとに単調増加
     <Fact>
     Public Sub NrNq_K_FinitePositiveIncreasing()
         Assert.Equal(1.0, Cal_NrNq_K.Cal_Nqk_K(0), 9)
         Assert.Equal(0.0, Cal_NrNq_K.Cal_Nrk_K(0), 9)
-        For x As Double = 15 To 50.05 Step 0.1
-            Assert.True(Cal_NrNq_K.Cal_Nrk_K(x) > 0 AndAlso Not Double.IsInfinity(Cal_NrNq_K.Cal_Nrk_K(x + 0.1)))
-            Assert.True(Cal_NrNq_K.Cal_Nqk_K(x + 0.1) > Cal_NrNq_K.Cal_Nqk_K(x) AndAlso Cal_NrNq_K.Cal_Nrk_K(x + 0.1) > Cal_NrNq_K.Cal_Nrk_K(x))
+        For x As Double = 15 To 50
+            Assert.True(Cal_NrNq_K.Cal_Nrk_K(x) > 0 AndAlso Not Double.IsInfinity(Cal_NrNq_K.Cal_Nrk_K(x + 1)))
+            Assert.True(Cal_NrNq_K.Cal_Nqk_K(x + 1) > Cal_NrNq_K.Cal_Nqk_K(x) AndAlso Cal_NrNq_K.Cal_Nrk_K(x + 1) > Cal_NrNq_K.Cal_Nrk_K(x))
         Next
     End Sub
 End Class

@@ -22,5 +22,14 @@ Partial Public Class TabTests
         End With
         Assert.Equal({0, 1}, {NORNELOR.khn.b_case(0, 1), NORNELOR.khn.b_case(2, 2)})
         Assert.Equal(0.5, NORNELOR.khn.n_choi(1))
+
+        ' b. タイ材取付点高だけを変えても変更あり（保存確認の対象）
+        With BRARENIX.My.MyProject.Forms.FrmMain
+            .Tool_Bt00.Checked = True
+            CDY.Copy(NORNELOR) : FState.Dirty = 0
+            .Txt_gm0002.Text = "4.200"
+            .Tool_Bt01.Checked = True
+        End With
+        Assert.Equal(-1, FState.Dirty)
     End Sub
 End Class
