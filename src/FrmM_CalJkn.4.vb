@@ -45,8 +45,8 @@ Partial Public Class FrmM_CalJkn
 
 #Region "Set_Nr_Nq_K"
     ''' <summary>
-    ''' Computes Nr and Nq from the angle instead of a table. The angle is capped at 40 but not
-    ''' floored and has no lower limit, so blank input reaches the functions as 0.
+    ''' Computes Nr and Nq from the angle instead of a table. The angle is capped at 40 and has no
+    ''' lower limit, so blank input reaches the functions as 0; the functions cut its fraction.
     ''' </summary>
     Private Sub Set_Nr_Nq_K(ByVal sw As Integer)
         Dim ph, nr, nq As Double

@@ -249,8 +249,8 @@ Partial Public Class FrmM_WavSgn
             If TypeOf Grid.Columns(i) Is DataGridViewTextBoxColumn Then
                 Grid.Set_KetaMoji(i, "##0.000", True)
             End If
-            ' Every column is 75 wide, so the width is 1 plus 75 per column. For example, 14
-            ' columns give 1 + 14 × 75 = 1051.
+            ' Every column is 75 wide, so the width is 1 plus 75 per visible column. For example,
+            ' 14 columns give 1 + 14 × 75 = 1051.
             Grid.Columns(i).Width = 75
         Next
 
