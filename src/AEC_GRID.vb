@@ -44,6 +44,12 @@ Public Class AEC_GRID
     Private ReadOnly ImgE As New Dictionary(Of Integer, Image)  '列毎の画像（無効時）
     Private ReadOnly TVal As New List(Of Tuple(Of Integer, Integer, String))   'Set_CellTVal のロック条件
 
+    Public Sub New()
+        ' Mono は、列を含めた幅で横スクロール不要のグリッドでも Enter 等で最終列へ移ると
+        ' 既定の Maximum(100) だけ横へずらすため、0 にしておく（必要な時は自動で設定される）
+        HorizontalScrollBar.Maximum = 0
+    End Sub
+
     Public WriteOnly Property Img_Val_True(ByVal col As Integer) As Image
         Set(ByVal value As Image)
             ImgT(col) = value

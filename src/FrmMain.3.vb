@@ -145,14 +145,14 @@ Partial Public Class FrmMain
         Next i
         For i = 3 To 8
             Grid.Columns.Add(New DataGridViewImageColumn)
-            Grid.Columns(i).Width = 39
+            Grid.Columns(i).Width = Lbl_gm0014.Width - 1
             Grid.Img_Val_False(i) = ImageList1.Images(0)   '画像（OFF）
             Grid.Img_Val_True(i) = ImageList1.Images(1)    '画像（ON）
             Grid.Img_Enb_False(i) = ImageList1.Images(0)   '画像（ON 無効時）
         Next i
-        Grid.Columns(0).Width = 131
-        Grid.Columns(1).Width = 67
-        Grid.Columns(2).Width = 67
+        Grid.Columns(0).Width = Panel76.Width - 1     '列幅は見出しに合わせる（フォントによる縮尺に従う）
+        Grid.Columns(1).Width = Panel75.Width - 1
+        Grid.Columns(2).Width = Panel112.Width - 1
         Grid.RowHeadersVisible = False
         Grid.ColumnHeadersVisible = False
         Grid.RowTemplate.Height = 26

@@ -141,6 +141,17 @@ Public Class TabTests
         End With
     End Sub
 
+    ' 腐食タブを開き、行の最終列で Enter を押しても、列は見出し（別ラベル）の下から横へずれない
+    <Fact>
+    Public Sub Fsk_EnterInLastColumnKeepsColumns()
+        Ready()
+        BRARENIX.My.MyProject.Forms.FrmMain.Tool_Bt06.Checked = True
+        Dim g = BRARENIX.My.MyProject.Forms.FrmM_FskSgn.GridofYFsk00
+        g.CurrentCell = g(5, 0)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Enter})
+        Assert.Equal(0, g.HorizontalScrollingOffset)
+    End Sub
+
     ' 模式図（表示のみ）：検討ケースの断面を選択肢に出す
     <Fact>
     Public Sub Msk_ListsCases()

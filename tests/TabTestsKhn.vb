@@ -32,4 +32,20 @@ Partial Public Class TabTests
         End With
         Assert.Equal(-1, FState.Dirty)
     End Sub
+
+    ' 漁港基準・二方向を考慮：6つのチェック列が Panel78 に収まり、各列の左罫線が見出しの左端に並ぶ（フォントの縮尺によらず）
+    <Fact>
+    Public Sub Khn_JokenColumnsUnderHeadings()
+        Ready()
+        With BRARENIX.My.MyProject.Forms.FrmMain
+            .Tool_Bt00.Checked = True
+            .Opt_gm0001.Checked = True : .Opt_gm0007.Checked = True
+            Dim g = .GridofJoken
+            Assert.True(g.Right <= .Panel78.ClientSize.Width, $"{g.Right} > {.Panel78.ClientSize.Width}")
+            Dim heads As Control() = {.Panel76, .Panel75, .Panel112, .Lbl_gm0014, .Label9, .Label265, .Label75, .Lbl_gm0018, .Lbl_gm0019}
+            For i As Integer = 0 To 8
+                Assert.InRange(g.Left + g.GetColumnDisplayRectangle(i, False).Left - 1 - heads(i).Left, -2, 2)
+            Next
+        End With
+    End Sub
 End Class
