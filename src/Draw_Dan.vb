@@ -240,7 +240,10 @@ Module Draw_Dan
         Next
 
         '描画用のPictureBoxのイメージプロパティを設定する
+        If Pic_bm IsNot Nothing Then Pic_bm.Dispose()
+        Dim oldImg As Image = Pic_gm.Image
         Pic_gm.Image = New Bitmap(Pic_gm.ClientRectangle.Width, Pic_gm.ClientRectangle.Height)
+        If oldImg IsNot Nothing Then oldImg.Dispose()
         'PictureBoxのGraphicsオブジェクトを取得する
         Pic_bm = Graphics.FromImage(Pic_gm.Image)
 
@@ -484,7 +487,7 @@ Module Draw_Dan
 
         Pic_bm.Clear(System.Drawing.Color.Black)
 
-        If nsw < 0 Then Exit Sub
+        If nsw < 0 Then Fnt.Dispose() : Exit Sub
 
         Try
 
@@ -831,6 +834,8 @@ Module Draw_Dan
             ' Any error leaves the picture blank black.
             Pic_bm.Clear(System.Drawing.Color.Black)
 
+        Finally
+            Fnt.Dispose()
         End Try
 
     End Sub
