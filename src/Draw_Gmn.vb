@@ -185,6 +185,8 @@ Module Draw_Gmn
                 End If
             End If
         End With
+        fn.Dispose()
+        fn2.Dispose()
         ' Queues a repaint of Pic_gm once the drawing is done.
         Pic_gm.Invalidate()
     End Sub
@@ -578,6 +580,8 @@ Module Draw_Gmn
 
             End Select
         End With
+        fn.Dispose()
+        fn2.Dispose()
         Pic_gm.Invalidate()
     End Sub
     ''' <summary>
@@ -1019,6 +1023,7 @@ Module Draw_Gmn
         ' A zero range on either axis, for example when every X is 0, leaves before clearing or
         ' repainting, so the previous picture stays on screen.
         If xsyu = 0D Or ysyu = 0D Then
+            fn.Dispose()
             Exit Sub
         End If
         ' Taking the larger ratio gives one scale for both axes, so the profile keeps its shape
@@ -1028,11 +1033,10 @@ Module Draw_Gmn
         Else
             syu = ysyu
         End If
-        ' ky is whole pixels per grid unit, and syu is recomputed from it. Example: an X range of
+        ' ky is pixels per grid unit, and syu is recomputed from it. Example: an X range of
         ' 40 over 400 pixels gives 0.1, and a Y range of 10 over 200 pixels gives 0.05. syu is
-        ' then 0.1 and ky is 10. When 1 / syu is below 0.5, ky rounds to 0 and every point lands
-        ' on the picture centre.
-        ky = CInt(1 / syu)                                                                                          'グリッドコントロールの間隔を求める
+        ' then 0.1 and ky is 10.
+        ky = CSng(1 / syu)                                                                                          'グリッドコントロールの間隔を求める
         syu = 1 / ky                                                                                                'グリッドコントロールと縮尺比の比較
         ' pw and ph are the picture centre; the centre of the coordinate extent (gx, gy) is mapped
         ' onto it.
@@ -1048,7 +1052,7 @@ Module Draw_Gmn
             For I = Int(beXmin) - 10 To Int(beXmax) + 10                                            'X座標の補助線と座標軸用のループ
                 mx = pw + CInt((I - gx) * ky)                                                       'X座標の際に設定した原点からの移動量X座標表示位置の計算のCInt！！更に丸める
                 If mx >= 0 And mx <= pw * 2 Then                                                         'X座標の第１象限内の時
-                    .DrawLine(Dot_BPen, mx, Pic_gm.ClientRectangle.Top + 1, mx, Pic_gm.ClientRectangle.Width - 1)          'X座標軸の引線
+                    .DrawLine(Dot_BPen, mx, Pic_gm.ClientRectangle.Top + 1, mx, Pic_gm.ClientRectangle.Height - 1)          'X座標軸の引線
                 End If
             Next I
             For I = Int(beYmin) - 10 To Int(beYmax) + 10                                            'Y座標の補助線と座標軸用のループ
@@ -1252,6 +1256,8 @@ Module Draw_Gmn
             .DrawString("港内", fn2, Brushes.White, px - 5 - 36 * scl, 5)
 
         End With
+        fn.Dispose()
+        fn2.Dispose()
         Pic_gm.Invalidate()                                                             '次元移動なのでInvalidateを使う為常に書き換えが必要
     End Sub
     ''' <summary>
