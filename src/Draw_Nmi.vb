@@ -1097,6 +1097,7 @@ Module Draw_Nmi
         ' This line is at 62*hrt, which becomes yz_min after rounding and is where the ti_tnb
         ' level plots.
         Pic_bm.DrawLine(Pn2, 1, sy, pboxsw, sy)
+        Pn2.Dispose()
 
         Pic_bm.DrawString("直", Buka2, Brushes.White, (sx + ex) / 2 - 8, sy + 15 * hrt)
         Pic_bm.DrawString("立", Buka2, Brushes.White, (sx + ex) / 2 - 8, sy + 32 * hrt)
@@ -1202,6 +1203,8 @@ Module Draw_Nmi
             End If
         Next
 
+        Buka.Dispose()
+        Buka2.Dispose()
         Pic_gm.Invalidate()
 
 
@@ -1241,6 +1244,7 @@ Module Draw_Nmi
             dgt = Val(Grid.Rows(i).Cells(3).Value)
             If dx_max < dgt Then dx_max = dgt
         Next
+        x_max = dx_max
 
         xz_max = sx_max
         xz_min = sx_min
