@@ -39,7 +39,9 @@ Module Draw_NrNq
 
         ymax = System.Math.Log10(200.0)
         ymin = System.Math.Log10(1.0)
+        Dim oldImage As Image = Pic_gm.Image
         Pic_gm.Image = New Bitmap(Pic_gm.ClientRectangle.Width, Pic_gm.ClientRectangle.Height)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         mg = Graphics.FromImage(Pic_gm.Image) 'memory image
 
         Pic_L = Pic_gm.ClientRectangle.Left + 30
@@ -276,6 +278,11 @@ Module Draw_NrNq
             '再描画
             mg.FillRectangle(fillbrush, 0, 0, Pic_gm.Width, Pic_gm.Height)
         End If
+
+        mg.Dispose()
+        fillbrush.Dispose()
+        ft1.Dispose()
+        ft2.Dispose()
 
     End Sub
 End Module
