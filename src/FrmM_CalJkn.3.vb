@@ -245,6 +245,10 @@ Partial Public Class FrmM_CalJkn
         If NORNELOR.Cal.Sj.swS <> CDY.Cal.Sj.swS Then Chk_TabData_Cal = -1
         '//(S)の計算方法
         If NORNELOR.Cal.Sj.sw_cal_s_Nrq <> CDY.Cal.Sj.sw_cal_s_Nrq Then Chk_TabData_Cal = -1
+        '//表示単位
+        For i = 0 To 1
+            If NORNELOR.Cal.Sj.Gnm(i) <> CDY.Cal.Sj.Gnm(i) Then Chk_TabData_Cal = -1
+        Next i
 
         If NORNELOR.Cal.Sj.Bta <> CDY.Cal.Sj.Bta Then Chk_TabData_Cal = -1
         If NORNELOR.Cal.Sj.Fai <> CDY.Cal.Sj.Fai Then Chk_TabData_Cal = -1

@@ -183,6 +183,11 @@ Public Class TabTests
         f.Get_TabData_Cal()
         Assert.Equal({1, 0}, {NORNELOR.Cal.Cal_sw(0, 1), NORNELOR.Cal.Cal_sw(1, 0)})
         Assert.Equal(30.6, NORNELOR.Cal.Sj.Fai)
+        ' 単位体積重量だけを変えても変更として扱う
+        CDY.Copy(NORNELOR)
+        f.Txt_gm0850.Text = "9.500"
+        f.Get_TabData_Cal()
+        Assert.Equal(-1, f.Chk_TabData_Cal())
     End Sub
 
     <Fact>
