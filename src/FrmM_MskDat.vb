@@ -127,6 +127,7 @@ Public Class FrmM_MskDat
         ' dropped anyway.
         Mouse_sw = -1                           ' マウス範囲スイッチクリア
         Disp_mode = -1                          ' 拡大縮小スイッチクリア
+        Raver_DispSW = False                    ' 描画中のToggleｸﾘｱ
 
         If File_Moshiki_Flg Then                ' ファイル情報あり、
             If NORNELOR.jbk.np < 1 Then Exit Sub       ' かつ、断面数ＯＫなら
@@ -178,13 +179,13 @@ Public Class FrmM_MskDat
         Set_Mk_NORNELOR_Dsp()                           ' 画面表示データセット
         '''''''''''''''''''''''''''''''''''''''''' 範囲指定枠  Mouse_sw = 1
         If Raver_DispSW Then
-            ' Drawn into the same bitmap after the data set above, so the band lies over the
-            ' figure. Raver_DispSW is cleared only in MouseDown, when the rectangle ends or is
-            ' cancelled.
-            Pic_bm.DrawLine(Pens.Yellow, Mouse_xa, Mouse_ya, Mouse_xa, Mouse_yb)
-            Pic_bm.DrawLine(Pens.Yellow, Mouse_xa, Mouse_yb, Mouse_xb, Mouse_yb)
-            Pic_bm.DrawLine(Pens.Yellow, Mouse_xb, Mouse_yb, Mouse_xb, Mouse_ya)
-            Pic_bm.DrawLine(Pens.Yellow, Mouse_xb, Mouse_ya, Mouse_xa, Mouse_ya)
+            ' Drawn on the paint surface after the box has drawn its image, so the band lies over
+            ' the figure. Raver_DispSW is cleared in MouseDown, when the rectangle ends or is
+            ' cancelled, and by the full-view button.
+            e.Graphics.DrawLine(Pens.Yellow, Mouse_xa, Mouse_ya, Mouse_xa, Mouse_yb)
+            e.Graphics.DrawLine(Pens.Yellow, Mouse_xa, Mouse_yb, Mouse_xb, Mouse_yb)
+            e.Graphics.DrawLine(Pens.Yellow, Mouse_xb, Mouse_yb, Mouse_xb, Mouse_ya)
+            e.Graphics.DrawLine(Pens.Yellow, Mouse_xb, Mouse_ya, Mouse_xa, Mouse_ya)
         End If
     End Sub
 
