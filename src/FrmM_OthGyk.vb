@@ -40,8 +40,8 @@ Partial Public Class FrmM_OthGyk
 
         Lbl_gm1110.Text = sName(0)
         Lbl_gm1111.Text = sName(1)
-        Label563.Text = sName(0)
-        Label564.Text = sName(1)
+        Label563.Text = sName(2)
+        Label564.Text = sName(3)
 
     End Sub
     Public Sub Set_Control_Gyk()
