@@ -563,9 +563,9 @@ Public Class FrmM_TziSgn
         Gpb_gm0302.Enabled = Opt_gm0300.Checked
         'タイ材諸元の選択
         If Opt.Checked Then
-            ' The group box takes the chosen option's name, so it no longer carries its designer
+            ' The group box caption takes the chosen option's caption, and keeps its designer
             ' name.
-            Gpb_gm0303.Name = Opt.Name
+            Gpb_gm0303.Text = Opt.Text
         End If
 
         If Opt_gm0300.Checked Then
