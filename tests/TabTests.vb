@@ -85,6 +85,7 @@ Public Class TabTests
             .Njk.sw4(0) = 1 : .Njk.sw1(0) = 1 : .Njk.ll(0) = 50 : .Njk.sw_ram(0) = 1
             .Njk.GK(0).np = 1 : .Njk.GK(0).xi(0) = 2 : .Njk.GK(0).xj(0) = -1
             .Njk.htg(2).hts_sw(0) = 1 : .Njk.htg(2).hts_ps(0) = 4.5
+            .Njk.hy(0) = 2.5                                            '黒田式の列：合田式の表には無い
         End With
         f.Set_TabData_Wav()
         Dim g = f.GridofWave0
@@ -115,6 +116,7 @@ Public Class TabTests
             Assert.Equal(2, .GK(0).np)
             Assert.Equal(-4.0, .GK(0).xj(1))
             Assert.Equal(5.0, .htg(2).hts_ps(0))
+            Assert.Equal(2.5, .hy(0))
         End With
     End Sub
 
