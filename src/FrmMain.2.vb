@@ -190,7 +190,7 @@ Label01:
         If NORNELOR.Hrs.count <> CDY.Hrs.count Then     '部材数に変更有り
             Chk_MnuData = -1
         Else
-            For i = 0 To NORNELOR.Hrs.count
+            For i = 0 To NORNELOR.Hrs.count - 1
 
                 If NORNELOR.Tai.Hrs.sw(i) <> CDY.Tai.Hrs.sw(i) Then Chk_MnuData = -1
 
