@@ -803,10 +803,10 @@ Partial Public Class FrmMain
         End If
 
 
-        Call File_Open(1, RecentFile(Idx).Text)
+        Dim ErrSw As Integer = File_Open(1, RecentFile(Idx).Text)
 
         FILE_NEW_FLG = 0
-        Call Set_FileOpen_Form(0)
+        Call Set_FileOpen_Form(ErrSw)
 
     End Sub
     Private Sub MenuItem_End_Click(sender As Object, e As EventArgs) Handles MenuItem_End.Click
