@@ -53,6 +53,7 @@ Module Include
             Next
         End Sub
         Public Sub Copy(ByVal c_gyk As Gairyoku_Data)
+            np = c_gyk.np
             gcnt = CType(c_gyk.gcnt.Clone, Integer())
             gname = CType(c_gyk.gname.Clone, String())
             gh = CType(c_gyk.gh.Clone, Double(,))
@@ -626,6 +627,7 @@ Module Include
             Nt = CType(c_Ds.Nt.Clone, Double())
             Kh = CType(c_Ds.Kh.Clone, Double())
             E0 = CType(c_Ds.E0.Clone, Double())
+            SLsw = CType(c_Ds.SLsw.Clone, Integer())
         End Sub
 
     End Structure
@@ -752,6 +754,7 @@ Module Include
             tdist = mTai.tdist
             tdist_sw = mTai.tdist_sw
             tymsu = mTai.tymsu
+            tkaku = mTai.tkaku
             ' Tz is copied element by element because cloning the Tz array would share each
             ' Select_Data's sw array. The loop runs over this instance's Tz, so Init must have run
             ' here first.
