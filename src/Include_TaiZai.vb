@@ -1,7 +1,7 @@
 Module Include_TaiZai
 
     ''' <summary>
-    ''' Init fixes capacity at 101 entries (0 to 100). A file count above that throws inside the
+    ''' Init fixes capacity at 101 entries (0 to 100). A file count above that stops the
     ''' read loop, keeping only the names read so far.
     ''' </summary>
     Structure Taizai_Data                                           'taizaic         20131005
@@ -60,6 +60,7 @@ Module Include_TaiZai
                 Data = sr.ReadLine
                 For i = 0 To Include.NORNELOR.Tzi(sw).count - 1
                     Data = sr.ReadLine
+                    If Data Is Nothing OrElse i > UBound(Include.NORNELOR.Tzi(sw).nm) Then Exit For
                     ' Table 0 names use 14 characters with "#" trimmed from both ends and a φ
                     ' prefix. The other tables use the first 7 characters.
                     If sw = 0 Then
@@ -68,6 +69,7 @@ Module Include_TaiZai
                         Include.NORNELOR.Tzi(sw).nm(i) = "    " & Mid(Data, 1, 7)                                         '                20130906
                     End If
                 Next
+                Include.NORNELOR.Tzi(sw).count = i
             End Using
         Catch ex As Exception
         End Try
