@@ -257,7 +257,6 @@ Public Class frmRslt
     Private Sub Set_Grid_Rslt(ByVal Grid As AEC_GRID)
         Dim i As Integer
         Dim j As Integer
-        Dim k As Integer
         Dim pn As Integer
         Dim nm As Integer
         Dim moFnt As Font
@@ -289,21 +288,12 @@ Public Class frmRslt
             For i = 0 To Rst.wcnt - 1
                 Select Case w4
                     Case 0      ' 応力度
-                        For k = 0 To 1
-                            If Rst.ohnt(k, i) > 0 Then
-                                pn = pn + 1
-                            ElseIf Rst.ohnt(k, i) < 0 Then
-                                pn = pn - 1
-                            End If
-                        Next k
-                        ' pn is not reset per case here, so it is a running sum over every case.
-                        ' For example, two cases that each have both ohnt values at -1 give pn of
-                        ' -2, then -4. nm becomes 1, then 2, and the column shows "─" when nm
+                        ' A case counts as a failure when either row fails, and as not applicable
+                        ' only when both rows are not applicable. The column shows "─" when nm
                         ' equals wcnt.
-                        If pn = 0 And Rst.ohnt(0, i) * Rst.ohnt(1, i) < 0 Then
-                            pn = 1
-                        End If
-                        If pn < -1 Then
+                        If Rst.ohnt(0, i) > 0 Or Rst.ohnt(1, i) > 0 Then
+                            pn = pn + 1
+                        ElseIf Rst.ohnt(0, i) < 0 And Rst.ohnt(1, i) < 0 Then
                             nm = nm + 1
                         End If
                     Case 1      ' 支持力
@@ -533,7 +523,8 @@ Public Class frmRslt
 
         Try
             If CX >= 0 Then
-                Set_Result(CX)
+                Index = CX
+                Set_Result(Index)
             End If
         Catch ex As Exception
             '' Do  Nothing

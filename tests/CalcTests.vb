@@ -87,6 +87,13 @@ Public Class CalcTests
         Assert.True(Val(r.Lbl_ork_00.Text) > s1)
         Assert.Equal("×", r.GridofRslt1(0, 0).Value)
         r.Close()
+
+        ' 応力度が適用外のケースと満たすケースだけなら、集計は 〇
+        Rst.ohnt(0, 0) = -1 : Rst.ohnt(1, 0) = -1 : Rst.ohnt(0, 1) = 0 : Rst.ohnt(1, 1) = 0
+        r = BRARENIX.My.MyProject.Forms.frmRslt
+        r.Show()
+        Assert.Equal("〇", r.GridofRslt0(0, 0).Value)
+        r.Close()
     End Sub
 
     <Fact>
