@@ -27,7 +27,7 @@ Public Class frmRsltLst
 
     Private Sub Set_Grid_Rslt(ByVal Grid As AEC_GRID)
         Dim i, KStep, d1Min, d1Max As Integer
-        Dim KステラA, 応力 As Integer
+        Dim KステラA, 応力, 適用外 As Integer
 
         Grid.BorderStyle = BorderStyle.None
         ' Columns 0 to 3 below rely on this call leaving four columns.
@@ -129,13 +129,14 @@ Public Class frmRsltLst
                 Select Case KステラA
                     Case 0
                         '応力度を評価する場合は，鋼矢板壁も含め，応力度が全ての許容値以内に収まっていることを2.3.1の優先順位の3)により確認する．
+                        適用外 = 0
                         For 応力 = 0 To 1
                             If Rst.OHNT(応力, KStep) > 0 Then
                                 'Case 1
                                 d1Min = d1Min + 1
                             ElseIf Rst.OHNT(応力, KStep) < 0 Then
                                 'Case -1
-                                d1Min = d1Min - 1
+                                適用外 = 適用外 + 1
                             End If
                         Next
                         'Min、Max個数同一の場合は、No5と同一処理をする。
@@ -143,9 +144,9 @@ Public Class frmRsltLst
                             d1Min = 1
                         End If
 
-                        ' Example: two points each with OHNT -1,-1 give totals of -2 then -4.
+                        ' Example: two points each with OHNT -1,-1 are each not applicable.
                         ' d1Max reaches 2, equal to Wcnt, and the column shows ─.
-                        If d1Min < -1 Then
+                        If 適用外 = 2 Then
                             d1Max = d1Max + 1
                         End If
 
@@ -181,8 +182,7 @@ Public Class frmRsltLst
                 Grid.Rows(KStep).Cells(KステラA).Value = "〇"
                 Grid.Rows(KStep).Cells(KステラA).Style.BackColor = Color.DeepSkyBlue
             Else
-                ' Any nonzero total shows × unless every point was not applicable, negative totals
-                ' included.
+                ' Any failure shows × unless every point was not applicable.
                 Grid.Rows(KStep).Cells(KステラA).Value = "×"
                 Grid.Rows(KStep).Cells(KステラA).Style.BackColor = Color.Tomato
             End If
