@@ -1,7 +1,7 @@
 ''' <summary>
 ''' 計算 › 実行、計算 › 結果表示、帳票印刷、最新バージョンの確認。
-''' ライセンス確認は常に拒否するので、計算と帳票印刷は確認より後の手順 (FrmMain.4.vb MenuItem_RunCal_Click、
-''' FrmMain.3.vb MenuItem_Print_Click) をプログラムと同じ順に行う。外部プログラムはスタンドイン。
+''' ライセンス確認は常に拒否するので、計算と帳票印刷は確認より後の手順 (FrmMain.MenusAndEvents.vb MenuItem_RunCal_Click、
+''' FrmMain.InputAndFileMenu.vb MenuItem_Print_Click) をプログラムと同じ順に行う。外部プログラムはスタンドイン。
 ''' </summary>
 Public Class CalcTests
 

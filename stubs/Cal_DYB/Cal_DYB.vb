@@ -1,6 +1,6 @@
 ' Cal_DYB.exe のスタンドイン（二重矢板式防波堤の計算エンジン Cal_DYB.exe の代わり）
 ' 本物の計算エンジンはソースに無い。これは本物の設計計算を再現しない代用品で、数値は説明用
-' (illustrative) であり設計には使えない。BRARENIX の 計算 › 実行（FrmMain.4.vb ProgressDialog_DoWork）が
+' (illustrative) であり設計には使えない。BRARENIX の 計算 › 実行（FrmMain.MenusAndEvents.vb ProgressDialog_DoWork）が
 ' 引数なしで起動する。カレントフォルダは NORNELOR_PATH。
 '
 ' 入力 : DYB_WIN.CAL（SaveFileAs の書式、Shift-JIS）、タイ材名称表 TIRDD.DAT / TIBL_A.DAT / TIKBL_A.DAT /

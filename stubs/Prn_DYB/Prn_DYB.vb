@@ -1,5 +1,5 @@
 ' Prn_DYB.exe のスタンドイン（帳票作成プログラム Prn_DYB.exe の代わり）
-' 本物の帳票作成プログラムはソースに無い。BRARENIX の 計算 › 実行（FrmMain.4.vb ProgressDialog_DoWork）が
+' 本物の帳票作成プログラムはソースに無い。BRARENIX の 計算 › 実行（FrmMain.MenusAndEvents.vb ProgressDialog_DoWork）が
 ' Cal_DYB.exe の正常終了後に引数なしで起動する。カレントフォルダは NORNELOR_PATH。
 ' rslt_data.csv（OpenFile_Rslt の書式）をテキストの一覧に直して DYB_WIN.pdt に書く（Shift-JIS）。
 ' *.pdt は起動時と計算前に BRARENIX が消すので、古い帳票は残らない。帳票は VIEWAEC2007.EXE が表示する。

@@ -1,5 +1,5 @@
 ' VIEWAEC2007.EXE のスタンドイン（帳票ビューア VIEWAEC2007.EXE の代わり）
-' 本物のビューアはソースに無い。BRARENIX の 帳票印刷（FrmMain.3.vb MenuItem_Print_Click）が
+' 本物のビューアはソースに無い。BRARENIX の 帳票印刷（FrmMain.InputAndFileMenu.vb MenuItem_Print_Click）が
 ' "/NotEdit /PDTOPEN" を付けて起動し、閉じるまで待つ（引数は読まない）。カレントフォルダの DYB_WIN.pdt
 ' （Prn_DYB.exe のスタンドインが書くテキスト帳票）を読み取り専用のウィンドウに表示するだけ。
 Module VIEWAEC2007
