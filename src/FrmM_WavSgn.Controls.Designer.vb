@@ -1,6 +1,59 @@
 Partial Class FrmM_WavSgn
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents Tab_C005 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P050 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm0504 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0506 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0505 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pic_gm0500 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_gm0502 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0503 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0501 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0500 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Gpb_gm0502 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0504 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0503 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0502 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0501 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox91 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pnl_gm0503 As System.Windows.Forms.Panel
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0503 As System.Windows.Forms.TextBox
+    Friend WithEvents Opt_gm0517 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0516 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox92 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0515 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pnl_gm0502 As System.Windows.Forms.Panel
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0502 As System.Windows.Forms.TextBox
+    Friend WithEvents Opt_gm0514 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0500 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel41 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox95 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0513 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0512 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pnl_gm0501 As System.Windows.Forms.Panel
+    Friend WithEvents Label483 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0501 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox94 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0511 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0510 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pnl_gm0500 As System.Windows.Forms.Panel
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0500 As System.Windows.Forms.TextBox
+    Friend WithEvents Bt_Help0500 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0501 As System.Windows.Forms.Button
+    Friend WithEvents Pnl_gm0506 As System.Windows.Forms.Panel
+    Friend WithEvents Gpb_gm0511 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel115 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pnl_gm0512 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0512 As System.Windows.Forms.TextBox
+    Friend WithEvents Label404 As System.Windows.Forms.Label
+    Friend WithEvents Opt_gm0525 As System.Windows.Forms.RadioButton
     Friend WithEvents Opt_gm0524 As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
     Friend WithEvents Pnl_gm0513 As System.Windows.Forms.Panel
