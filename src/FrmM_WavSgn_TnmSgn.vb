@@ -1,5 +1,5 @@
 Public Class FrmM_WavSgn_TnmSgn
-    Public nIndex As Integer                                        '0:引き 1:押し
+    Public nIndex As Integer                                        '0:押し 1:引き
     Private frmTns() As FrmM_WavSgn_TnmSgn_Dat                      '津波データ入力画面 
     Private Tab_PgT() As TabPage                                    'タブページ対応用
     Private Txt_Wv() As TextBox                                     'テキストボックス対応用
@@ -29,15 +29,15 @@ Public Class FrmM_WavSgn_TnmSgn
 
         '引き波・押し波を判定
         Select Case nIndex
-            Case 0                                          '引き波時
+            Case 0                                          '押し波時
                 Tab_P050.Text = "津波(押波時)"
-            Case 1                                          '押し波時
+            Case 1                                          '引き波時
                 Tab_P050.Text = "津波(引波時)"
         End Select
 
         For i = 0 To frmTns.Length - 1
             frmTns(i) = New FrmM_WavSgn_TnmSgn_Dat          'データ入力用のユーザーフォームを生成
-            frmTns(i).nIndex = nIndex                       '0:引き 1:押し
+            frmTns(i).nIndex = nIndex                       '0:押し 1:引き
             frmTns(i).TIndex = i                            'インデックス(0..津波防潮堤天端高 1..総合諸元)    
             frmTns(i).D_Flg = 0
             Tab_PgT(i) = frmTns(i).Tab_Tnp00                                            '順次タブページを指定
