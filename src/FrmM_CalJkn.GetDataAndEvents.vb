@@ -143,9 +143,9 @@ Partial Public Class FrmM_CalJkn
         '(S)の計算方法
         If Opt_gm0882.Checked = ON_ Then NORNELOR.Cal.Sj.sw_cal_s_Nrq = 0 Else NORNELOR.Cal.Sj.sw_cal_s_Nrq = 1
 
-        '表示単位
+        '単位体積重量
         For i = 0 To 1
-            ' Txt_Siji(0) and (1) are the display units. The parameters start at index 2.
+            ' Txt_Siji(0) and (1) are the unit weights γ1 and γ2. The parameters start at index 2.
             NORNELOR.Cal.Sj.Gnm(i) = Val(Txt_Siji(i).Text)
         Next i
         'Sij2を読む ************
@@ -245,7 +245,7 @@ Partial Public Class FrmM_CalJkn
         If NORNELOR.Cal.Sj.swS <> CDY.Cal.Sj.swS Then Chk_TabData_Cal = -1
         '//(S)の計算方法
         If NORNELOR.Cal.Sj.sw_cal_s_Nrq <> CDY.Cal.Sj.sw_cal_s_Nrq Then Chk_TabData_Cal = -1
-        '//表示単位
+        '//単位体積重量
         For i = 0 To 1
             If NORNELOR.Cal.Sj.Gnm(i) <> CDY.Cal.Sj.Gnm(i) Then Chk_TabData_Cal = -1
         Next i
