@@ -521,24 +521,7 @@ Partial Public Class FrmM_WavSgn
         Grid.EndEdit()
 
         lst_n.Init(4)
-
-        lst_n.sw1 = CType(NORNELOR.Njk.sw1.Clone, Integer())
-        lst_n.sw2 = CType(NORNELOR.Njk.sw2.Clone, Integer())
-        lst_n.sw3 = CType(NORNELOR.Njk.sw3.Clone, Integer())
-        lst_n.sw4 = CType(NORNELOR.Njk.sw4.Clone, Integer())
-
-        lst_n.hy = CType(NORNELOR.Njk.hy.Clone, Double())
-        lst_n.hd = CType(NORNELOR.Njk.hd.Clone, Double())
-        lst_n.ll = CType(NORNELOR.Njk.ll.Clone, Double())
-        lst_n.tt = CType(NORNELOR.Njk.tt.Clone, Double())
-        lst_n.bt = CType(NORNELOR.Njk.bt.Clone, Double())
-        lst_n.hb = CType(NORNELOR.Njk.hb.Clone, Double())
-        lst_n.h0d = CType(NORNELOR.Njk.h0d.Clone, Double())
-
-        lst_n.sw_ram = CType(NORNELOR.Njk.sw_ram.Clone, Integer())
-        lst_n.ram0 = CType(NORNELOR.Njk.ram0.Clone, Double())
-        lst_n.ram1 = CType(NORNELOR.Njk.ram1.Clone, Double())
-        lst_n.ram2 = CType(NORNELOR.Njk.ram2.Clone, Double())
+        lst_n.Copy(NORNELOR.Njk)
 
         Select Case Index
             Case 0
