@@ -139,11 +139,6 @@ Public Class frmRsltLst
                                 適用外 = 適用外 + 1
                             End If
                         Next
-                        'Min、Max個数同一の場合は、No5と同一処理をする。
-                        If d1Min = 0 And Rst.OHNT(0, KStep) * Rst.OHNT(1, KStep) < 0 Then
-                            d1Min = 1
-                        End If
-
                         ' Example: two points each with OHNT -1,-1 are each not applicable.
                         ' d1Max reaches 2, equal to Wcnt, and the column shows ─.
                         If 適用外 = 2 Then
