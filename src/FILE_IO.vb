@@ -97,7 +97,7 @@ EnterPoint:
         If FileName <> "" Then
             ' FSW = 1 because the dialog already returns a full path with extension, and sw = 1
             ' puts it on the recent-files menu.
-            File_SaveData(FileName, 1, 1)
+            If File_SaveData(FileName, 1, 1) <> 0 Then Return False
         Else
             File_SaveAs = False
             Exit Function
@@ -106,8 +106,8 @@ EnterPoint:
     End Function
 
     ''' <summary>
-    ''' Returns -1 when the data was written and 0 when there was no name. When the new-document
-    ''' path goes through File_SaveAs, True and False convert to -1 and 0.
+    ''' Returns -1 when the data was written and 0 when there was no name or it was not written.
+    ''' When the new-document path goes through File_SaveAs, True and False convert to -1 and 0.
     ''' </summary>
     Public Function File_Save() As Integer
 
@@ -128,7 +128,7 @@ EnterPoint:
                 ' ZIP_SW is 1 after a .wdb open or a new document and 0 after a .dbz open. So only
                 ' the first save in .dbz form updates the recent-files menu, and the switch is
                 ' cleared afterwards.
-                File_SaveData(FileName, FSW, ZIP_SW)
+                If File_SaveData(FileName, FSW, ZIP_SW) <> 0 Then Return 0
                 ZIP_SW = 0
             Else
                 File_Save = 0
@@ -144,11 +144,12 @@ EnterPoint:
 
     ''' <summary>
     ''' The three working files are written into NORNELOR_CPATH first and then zipped. The order matters:
-    ''' the archive must hold the data just written.
+    ''' the archive must hold the data just written. Returns -1, with the archive untouched, when the
+    ''' data file could not be written, and 0 otherwise.
     ''' </summary>
-    Public Sub File_SaveData(ByVal StrFileName As String, ByVal FSW As Integer, ByVal sw As Integer)
+    Public Function File_SaveData(ByVal StrFileName As String, ByVal FSW As Integer, ByVal sw As Integer) As Integer
 
-        SaveFileAs(NORNELOR_CPATH & "WDB_Data.txt", 0)
+        If SaveFileAs(NORNELOR_CPATH & "WDB_Data.txt", 0) <> 0 Then Return -1
 
         Save_Add_KoYit_Data(NORNELOR_CPATH & "ApYkData.KYT")
         Save_Add_Hroks_Data(NORNELOR_CPATH & "ApHsData.hos")
@@ -173,11 +174,12 @@ EnterPoint:
 
         NORNELOR_TKTL = Left(NORNELOR_FTITL, Len(NORNELOR_FTITL) - 4)
         FrmMain.Text = frmMainName & NORNELOR_TKTL
-    End Sub
+        Return 0
+    End Function
 
     ''' <summary>
-    ''' Returns 0 when nothing is unsaved or the save succeeded, 1 when the user chose No or the
-    ''' save did not happen, and 2 on Cancel. Callers stop only on 2.
+    ''' Returns 0 when nothing is unsaved or the save succeeded, 1 when the user chose No, and 2 on
+    ''' Cancel or when the save did not happen. Callers stop only on 2.
     ''' </summary>
     Public Function SaveCheck() As Object
 
@@ -192,7 +194,7 @@ EnterPoint:
 
                 'データ保存
                 If File_Save() = 0 Then
-                    SaveCheck = 1
+                    SaveCheck = 2
                 Else
                     SaveCheck = 0
                 End If
@@ -274,9 +276,11 @@ EnterPoint:
 
     ''' <summary>
     ''' The data is reset and the default KNy/KHS sets are copied in before reading. This way data
-    ''' absent from a file keeps those defaults instead of the previous document's values.
+    ''' absent from a file keeps those defaults instead of the previous document's values. A file
+    ''' that can't be read in full is reported and a new document takes the place of the half-read data.
     ''' </summary>
     Public Function File_Open_SetFMenu(ByVal StrOpenFileName As String) As Object
+        Dim Rd As Integer
 
         SelPtnB = -1
         GetFilePath(StrOpenFileName, NORNELOR_FPath, NORNELOR_FTITL)
@@ -301,7 +305,7 @@ EnterPoint:
 
             Zip_to_File(NORNELOR_PATH, NORNELOR_CPATH, StrOpenFileName)
 
-            OpenFileAs(NORNELOR_CPATH & "WDB_Data.txt")
+            Rd = OpenFileAs(NORNELOR_CPATH & "WDB_Data.txt")
 
             Read_Add_KoYit_Data(NORNELOR_CPATH & "ApYkData.KYT", NORNELOR.Nya)
             Read_Add_Hroks_Data(NORNELOR_CPATH & "ApHsData.hos", NORNELOR.Hrs)
@@ -312,11 +316,17 @@ EnterPoint:
 
             ' A .wdb is a loose text file. Its side files are found next to it as title.NKY and
             ' title.hos. ZIP_SW = 1 makes the next plain save write a .dbz and update the menu.
-            OpenFileAs(StrOpenFileName)
+            Rd = OpenFileAs(StrOpenFileName)
             Read_Add_KoYit_Data(NORNELOR_FPath & NORNELOR_TKTL & ".NKY", NORNELOR.Nya)
             Read_Add_Hroks_Data(NORNELOR_FPath & NORNELOR_TKTL & ".hos", NORNELOR.Hrs)
 
             ZIP_SW = 1
+        End If
+
+        If Rd <> 0 Then
+            MsgBox(StrOpenFileName & "を読み込めません。", MsgBoxStyle.Critical, "読み込みエラー")
+            FState.Dirty = 0
+            Return File_Open_New()
         End If
 
         FrmMain.Text = frmMainName & NORNELOR_TKTL
@@ -1241,6 +1251,8 @@ EnterPoint:
                 ':05.04.01 ADD start {
                 'BKSはファイルを分離し、中にはSW追加(2005.01.05 追加)
 
+                ' A file that ended before this line was cut short: each read past its end gave 0.
+                If stmp Is Nothing Then Throw New EndOfStreamException(OpenFileName)
                 If CHK_SYS_VER >= 12000 Then
                     '   ': '2004.12    Saveファイルの中にBKS項目保存
                     Read_BKS_Data(Fs)
@@ -1255,12 +1267,12 @@ EnterPoint:
             End Using
 
 
-            ' Dirty is cleared only when every read finished. Any exception is swallowed: NORNELOR
-            ' keeps whatever was read so far, Dirty is unchanged, and the function still returns
-            ' 0.
+            ' Dirty is cleared only when every read finished. A read that fails or ends early
+            ' returns -1: NORNELOR keeps whatever was read so far and Dirty is unchanged.
             FState.Dirty = 0
 
         Catch objException As Exception
+            Return -1
         End Try
 
 
@@ -1858,11 +1870,13 @@ EnterPoint:
             ' CDY is refreshed after the write so the common copy matches what was just saved.
             CDY.Copy(NORNELOR)
 
-            ' Only sw = 0 clears the dirty flag. Errors are swallowed, and 0 is returned whether
-            ' or not the file was written.
+            ' Only sw = 0 clears the dirty flag. An error is shown and -1 is returned, so a file
+            ' that was not written in full is not used.
             If sw = 0 Then FState.Dirty = 0
 
         Catch objException As Exception
+            MsgBox(SaveFileName & "に書き込めません。" & vbCrLf & objException.Message, MsgBoxStyle.Critical, "書き込みエラー")
+            Return -1
         End Try
 
         SaveFileAs = 0
@@ -1989,7 +2003,7 @@ EnterPoint:
             Next
 
         Catch objException As Exception
-            ' Errors are passed on to the caller, SaveFileAs, whose own handler swallows them.
+            ' Errors are passed on to the caller, SaveFileAs, whose own handler shows them.
             Throw objException
         End Try
 
@@ -2064,9 +2078,10 @@ EnterPoint:
                     NORNELOR.BKS.SJD(j1).mG(j2) = Val(Mid(stmp, 23, 11))
                 Next
             Next
+            If stmp Is Nothing Then Throw New EndOfStreamException()
 
         Catch objException As Exception
-            ' Rethrown to the caller. OpenFileAs and Open_BKS_Data both swallow it.
+            ' Rethrown to the caller. OpenFileAs returns -1 for it; Open_BKS_Data swallows it.
             Throw objException
         End Try
 
@@ -2117,7 +2132,7 @@ EnterPoint:
             .Filter = strFilter
             .InitialDirectory = NORNELOR_FPath
             .OverwritePrompt = False
-            .DefaultExt = ".wdb"
+            .DefaultExt = ".dbz"
             strDefaultExt = FrmMain.SaveFileDialog1.DefaultExt
 
             If FrmMain.SaveFileDialog1.ShowDialog() = DialogResult.OK Then

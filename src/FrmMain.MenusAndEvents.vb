@@ -80,7 +80,7 @@ Partial Public Class FrmMain
         '--------------
         'データをコピー
         '--------------
-        SaveFileAs("DYB_WIN.CAL", 1)
+        If SaveFileAs("DYB_WIN.CAL", 1) <> 0 Then Exit Sub
         '------------------------------
         'パスワードファイルをコピー
         '------------------------------
@@ -574,7 +574,7 @@ Partial Public Class FrmMain
         Dim Imp As String
         Dim Url As String
 
-        Imp = "?imp_Login_ID=" + UserID + "&imp_PassWord=" + UserPass + "&auto"
+        Imp = "?imp_Login_ID=" + Uri.EscapeDataString(UserID) + "&imp_PassWord=" + Uri.EscapeDataString(UserPass) + "&auto"
 
         If UserID = "" Or UserPass = "" Then
             Imp = ""

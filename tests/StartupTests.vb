@@ -9,7 +9,7 @@ Public Class StartupTests
 
     <Fact>
     Public Sub Dbz_SaveNewOpen_RoundTripWithAddedSections()
-        Main_Form()
+        Dim f As FrmMain = Main_Form()
         Dim dbz As String = Temp_Name("rt.dbz")
         NORNELOR.khn.gname = "往復テスト"
         NORNELOR.Cal.sw_Marume = 0          '版番号 15006 以下で読むと 1 になる
@@ -32,6 +32,31 @@ Public Class StartupTests
         Assert.Equal(32000.0, NORNELOR.Nya.II(KNy.count))
         Assert.Equal(KHS.count + 1, NORNELOR.Hrs.count)
         Assert.Equal("追加腹起Y", NORNELOR.Hrs.hnm(KHS.count))
+
+        '作業ファイルが書けない上書き保存：エラーを示して保存しなかったと返し、.dbz は前のまま
+        Dim wdb As String = NORNELOR_CPATH & "WDB_Data.txt"
+        NORNELOR.khn.gname = "書けない"
+        File.Delete(wdb) : Directory.CreateDirectory(wdb)
+        Close_Next_Dialog()
+        Dim saved As Integer = File_Save()
+        Directory.Delete(wdb)
+        Assert.Equal(0, saved)
+        File_Open(1, dbz)
+        Assert.Equal("往復テスト", NORNELOR.khn.gname)
+
+        '途中で切れたデータファイル（最後の行が無い、旧版 11007 の形式で半分まで）：読込みエラーを示し、読みかけのデータではなく新規の文書になる
+        Dim cut As String = Temp_Name("cut.wdb")
+        For Each old As Boolean In {False, True}
+            NORNELOR.khn.gname = "切れた"
+            SaveFileAs(cut, 1)
+            Dim b() As Byte = File.ReadAllBytes(cut)
+            If old Then b(1) = AscW("1") : ReDim Preserve b(b.Length \ 2) Else ReDim Preserve b(Array.LastIndexOf(b, CByte(10), b.Length - 2))
+            File.WriteAllBytes(cut, b)
+            Close_Next_Dialog()
+            File_Open(1, cut)
+            Assert.Equal("", NORNELOR.khn.gname)
+            Assert.Equal(nornelor_newName, f.Text)
+        Next
     End Sub
 
     <Fact>
@@ -49,6 +74,14 @@ Public Class StartupTests
         Assert.Equal(10.1, NORNELOR.khn.gnm_w)        '画面に無い水の単位体積重量は新規の文書から
         Assert.Equal(KNy.count, NORNELOR.Nya.count)
         Assert.Equal(nornelor_newName, f.Text)
+
+        '保存するかに「はい」、名前を付ける画面で取消し：新規にせず、入力は残る
+        NORNELOR.khn.gname = "残す"
+        FState.Dirty = -1
+        Close_Next_Dialog(DialogResult.Yes)
+        Assert.Equal(2, File_Open_New())
+        Assert.Equal("残す", NORNELOR.khn.gname)
+        FState.Dirty = 0
     End Sub
 
     <Fact>
@@ -123,9 +156,20 @@ Public Class StartupTests
     <Fact>
     Public Sub HelpButton_StartsBrowserAtManualPage()
         Dim f As FrmMain = Main_Form()
-        Dim before As New List(Of String)(Directory.GetDirectories("/proc"))
         f.Tool_Bt00.Checked = True                  '基本条件を表示してからヘルプ
-        f.Bt_Help0000.PerformClick()
+        Assert.EndsWith("操作説明.pdf#page=21", Browser_Command(AddressOf f.Bt_Help0000.PerformClick))
+
+        'ユーザーページ：ID とパスワードは URL の値として符号化して渡す
+        g_UserID = "user1" : g_UserPass = "pa&ss 1"
+        Dim cmd As String = Browser_Command(AddressOf f.MenuItem_User_Page.PerformClick)
+        g_UserID = "" : g_UserPass = ""
+        Assert.EndsWith("?imp_Login_ID=user1&imp_PassWord=pa%26ss%201&auto", cmd)
+    End Sub
+
+    ' act が起動した Browser.exe のコマンド行（起動を待って終わらせる）
+    Private Shared Function Browser_Command(ByVal act As Action) As String
+        Dim before As New List(Of String)(Directory.GetDirectories("/proc"))
+        act()
         Dim cmd As String = ""
         For t As Integer = 1 To 50
             For Each d As String In Directory.GetDirectories("/proc")
@@ -138,7 +182,7 @@ Public Class StartupTests
             If cmd <> "" Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Assert.EndsWith("操作説明.pdf#page=21", cmd)
-    End Sub
+        Return cmd
+    End Function
 
 End Class

@@ -16,13 +16,16 @@ Module TestMain
         Return f
     End Function
 
-    ' 次に開くモーダルの画面（メッセージボックス）を閉じる
-    Sub Close_Next_Dialog()
+    ' 次に開くモーダルの画面（メッセージボックス）を閉じる。answers を渡すと、先に開く画面から順にその答えを選び、その次の画面を閉じる
+    Sub Close_Next_Dialog(ByVal ParamArray answers() As DialogResult)
+        Dim left As New Queue(Of DialogResult)(answers)
+        Dim last As Form = Nothing
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each fm As Form In Application.OpenForms
-                                   If fm.Modal Then
-                                       t.Stop() : fm.Close()
+                                   If fm.Modal AndAlso fm IsNot last Then
+                                       last = fm
+                                       If left.Count = 0 Then t.Stop() : fm.Close() Else fm.DialogResult = left.Dequeue()
                                        Exit For
                                    End If
                                Next
